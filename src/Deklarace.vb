@@ -1,0 +1,6 @@
+Module Deklarace
+    ''' <summary>
+    ''' One instance shared by the whole program; FormReport reads its popis on load.
+    ''' </summary>
+    Public filtr As New Filtr1
+End Module

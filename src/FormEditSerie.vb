@@ -1,0 +1,77 @@
+Public Class FormEditSerie
+
+    Private Sub FormEditSerie_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        ' Commits any edit still pending in the focused control, so a value the user typed but
+        ' never left is saved.
+        Me.Validate()                   'Vyrazí uživatele z textového poe
+        ' Must follow Validate and come before Update. It commits the current row, including one
+        ' made by AddNew, into the DataTable.
+        Me.TabSerieBindingSource.EndEdit()
+        ' This sends added, changed and deleted rows to the database in one call. It runs after
+        ' closing, so a failure here cannot keep the dialog open.
+        Me.TabSerieTableAdapter.Update(Me.DataSetEvidenceTiketu.tabSerie)
+        Me.Close()
+    End Sub
+
+    Private Sub FormEditSerie_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.TabSerieTableAdapter.Fill(Me.DataSetEvidenceTiketu.tabSerie)
+        '############################################# Naplnìní TOOLSTRIP
+        Me.nacteniPoctuzaznamu()
+    End Sub
+
+    Sub nacteniPoctuzaznamu()
+        '############################################# Naplnìní TOOLSTRIP
+        Me.ToolStripZaznam_Aktualni.Text = TabSerieBindingSource.Position + 1         'Promìnná urèuje aktuální pozici na záznamu 
+        Me.ToolStripZaznam_Soucet.Text = "z " & TabSerieBindingSource.Count() - 0     'Promìnná urèuje poèet celkové poèet záznamù 
+    End Sub
+
+    Private Sub ToolStripButton_Delete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton_Delete.Click
+        'Smazání aktuálního záznamu v BindingSource
+        If TabSerieBindingSource.Count > 0 Then
+            ' The deletion reaches the database only when the form closes. The Count check avoids
+            ' removing at position -1.
+            TabSerieBindingSource.RemoveAt(Me.TabSerieBindingSource.Position)
+            '############################################# Naplnìní TOOLSTRIP
+            Me.nacteniPoctuzaznamu()
+        End If
+    End Sub
+
+    Private Sub ToolStripButton_Novy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton_Novy.Click
+        'Pøidá do tabSerie prázdné pole
+        TabSerieBindingSource.AddNew()
+        '############################################# Naplnìní TOOLSTRIP
+        Me.nacteniPoctuzaznamu()
+    End Sub
+
+    Private Sub ToolStripZaznam_MoveFirst_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripZaznam_MoveFirst.Click
+        TabSerieBindingSource.MoveFirst()         'Pøesun na 1. záznam v tabSerie
+        '############################################# Naplnìní TOOLSTRIP
+        Me.nacteniPoctuzaznamu()
+    End Sub
+
+    Private Sub ToolStripZaznam_MovePrevious_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripZaznam_MovePrevious.Click
+        TabSerieBindingSource.MovePrevious()       'Pøesun na pøedchozí záznam v tabSerie
+        '############################################# Naplnìní TOOLSTRIP
+        Me.nacteniPoctuzaznamu()
+    End Sub
+
+    Private Sub ToolStripZaznam_DalsiZaznam_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripZaznam_DalsiZaznam.Click
+        TabSerieBindingSource.MoveNext()           'Pøesun na následující záznam v tabSerie
+        '############################################# Naplnìní TOOLSTRIP
+        Me.nacteniPoctuzaznamu()
+    End Sub
+
+    Private Sub ToolStripZaznam_MoveLast_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripZaznam_MoveLast.Click
+        TabSerieBindingSource.MoveLast()          'Pøesun na poslední záznam v tabSerie
+        '############################################# Naplnìní TOOLSTRIP
+        Me.nacteniPoctuzaznamu()
+    End Sub
+
+    ''' <summary>
+    ''' Clicking a row moves Position without using the toolbar, so the counter is refreshed here
+    ''' too.
+    ''' </summary>
+    Private Sub TabSerieDataGridView_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabSerieDataGridView.Click
+        Me.nacteniPoctuzaznamu()
+    End Sub
+End Class
