@@ -120,4 +120,19 @@ Public Class Aktualizace1
             m_aktualizaceJe = False
         End Try
     End Sub
+
+    'otevreni stranky jednou za cas, podle hodnot ze souboru s verzema
+    Public Sub start()
+        ' Counts down once a day, on the first start of that day; the version file's nacistWWW
+        ' decides whether the page opens, its generujMin and generujMax when it opens next.
+        If m_posledniSPusteni < Now.Date Then
+            If My.Settings.AdKolik > 0 Then
+                My.Settings.AdKolik = My.Settings.AdKolik - 1
+            End If
+            If My.Settings.AdKolik = 0 And m_nacistWWW = 1 Then
+                Process.Start("http://tikety.example")
+                My.Settings.AdKolik = New Random().Next(m_generujMin, m_generujMax + 1)
+            End If
+        End If
+    End Sub
 End Class

@@ -563,6 +563,28 @@ Partial Public Class DataSetEvidenceTiketu
         Return type
     End Function
     
+    Public Delegate Sub tabHraRowChangeEventHandler(ByVal sender As Object, ByVal e As tabHraRowChangeEvent)
+    
+    Public Delegate Sub tabHraStátRowChangeEventHandler(ByVal sender As Object, ByVal e As tabHraStátRowChangeEvent)
+    
+    Public Delegate Sub tabHraStátLigaRowChangeEventHandler(ByVal sender As Object, ByVal e As tabHraStátLigaRowChangeEvent)
+    
+    Public Delegate Sub tabSazkovaKancelarRowChangeEventHandler(ByVal sender As Object, ByVal e As tabSazkovaKancelarRowChangeEvent)
+    
+    Public Delegate Sub tabSazkovaKancelarSbernaRowChangeEventHandler(ByVal sender As Object, ByVal e As tabSazkovaKancelarSbernaRowChangeEvent)
+    
+    Public Delegate Sub tabSerieRowChangeEventHandler(ByVal sender As Object, ByVal e As tabSerieRowChangeEvent)
+    
+    Public Delegate Sub tabTiketRowChangeEventHandler(ByVal sender As Object, ByVal e As tabTiketRowChangeEvent)
+    
+    Public Delegate Sub tabTiketZaznamRowChangeEventHandler(ByVal sender As Object, ByVal e As tabTiketZaznamRowChangeEvent)
+    
+    Public Delegate Sub tabTipRowChangeEventHandler(ByVal sender As Object, ByVal e As tabTipRowChangeEvent)
+    
+    Public Delegate Sub tabTypSazkyRowChangeEventHandler(ByVal sender As Object, ByVal e As tabTypSazkyRowChangeEvent)
+    
+    Public Delegate Sub tabNastaveniRowChangeEventHandler(ByVal sender As Object, ByVal e As tabNastaveniRowChangeEvent)
+    
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>

@@ -19,6 +19,8 @@ Public Class FormEditaceHra
         Me.TabHraStátLigaTableAdapter.Update(Me.DataSetEvidenceTiketu.tabHraStátLiga)
     End Sub
     Private Sub FormEditaceHra_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        NavazatNaRelaci(Me.TabHraStátBindingSource, "tabHratabHraStát")
+        NavazatNaRelaci(Me.TabHraStátLigaBindingSource, "tabHraStáttabHraStátLiga")
         ' The country and league grids show only rows related to the selected parent row.
         Me.TabHraTableAdapter.Fill(Me.DataSetEvidenceTiketu.tabHra)
         Me.TabHraStátTableAdapter.Fill(Me.DataSetEvidenceTiketu.tabHraStát)

@@ -16,6 +16,7 @@ Public Class FormEditaceSazkovky
     End Sub
 
     Private Sub FormEditaceSazkovky_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        NavazatNaRelaci(Me.TabSazkovaKancelarSbernaBindingSource, "tabSazkovaKancelartabSazkovaKancelarSberna")
         Me.TabSazkovaKancelarTableAdapter.Fill(Me.DataSetEvidenceTiketu.tabSazkovaKancelar)
         Me.TabSazkovaKancelarSbernaTableAdapter.Fill(Me.DataSetEvidenceTiketu.tabSazkovaKancelarSberna)
 

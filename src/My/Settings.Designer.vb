@@ -47,8 +47,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\evidenceTiketu.mdb;Pe"& _ 
-            "rsist Security Info=True;Jet OLEDB:Database Password=<database-password>")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=|DataDirectory|/evidenceTiketu.db")>  _
         Public ReadOnly Property evidenceTiketuConnectionString() As String
             Get
                 Return CType(Me("evidenceTiketuConnectionString"),String)

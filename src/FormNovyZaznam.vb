@@ -1,0 +1,38 @@
+Public Class FormNovyZaznam
+
+    Private Sub FormNovyZaznam_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' The country list is bound through the game relation and the league list through the
+        ' country relation, so each shows only the rows of the item selected above it.
+        NavazatNaRelaci(Me.TabHratabHraStátBindingSource, "tabHratabHraStát")
+        NavazatNaRelaci(Me.TabHraStáttabHraStátLigaBindingSource, "tabHraStáttabHraStátLiga")
+        Me.TabTipTableAdapter.FillSortaceDoNovyZaznam(Me.DataSetEvidenceTiketu.tabTip)
+        Me.TabHraTableAdapter.FillSortaceDoNovyZaznam(Me.DataSetEvidenceTiketu.tabHra)
+        Me.TabHraStátTableAdapter.FillSortaceDoNovyZaznam(Me.DataSetEvidenceTiketu.tabHraStát)
+        Me.TabHraStátLigaTableAdapter.FillSortaceDoNovyZaznam(Me.DataSetEvidenceTiketu.tabHraStátLiga)
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        ' The value members equal the display members, so the shown texts are stored. The odds are
+        ' converted from Decimal to Double and lie between 1 and 1000.
+        FormHlavni.TabTiketZaznamTableAdapter.Insert(FormHlavni._binIDTiketu.Text, DateTimePicker_Datum.Value.Date, TextBox_Domaci.Text, TextBox_Hoste.Text, TextBox_Skore.Text, Me.ComboBox_Tip.SelectedValue, CType(NumericUpDown_Kurz.Value, Double), Me.ComboBox_Hra.SelectedValue, Me.ComboBox_Zeme.SelectedValue, Me.ComboBox_Liga.SelectedValue, CShort(NumericUpDown_Kolo.Value), False, False, TextBox_Poznámka.Text)
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Countries and leagues are edited in the same editor as games, so all three lists reload.
+    ''' </summary>
+    Private Sub Button_EditaceHra_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_EditaceHra.Click
+        FormEditaceHra.ShowDialog()
+        Me.TabHraTableAdapter.FillSortaceDoNovyZaznam(Me.DataSetEvidenceTiketu.tabHra)
+        Me.TabHraStátTableAdapter.FillSortaceDoNovyZaznam(Me.DataSetEvidenceTiketu.tabHraStát)
+        Me.TabHraStátLigaTableAdapter.FillSortaceDoNovyZaznam(Me.DataSetEvidenceTiketu.tabHraStátLiga)
+        FormEditaceHra.Dispose()
+    End Sub
+
+    Private Sub Button_EditaceTip_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_EditaceTip.Click
+        FormTip.ShowDialog()
+        Me.TabTipTableAdapter.FillSortaceDoNovyZaznam(Me.DataSetEvidenceTiketu.tabTip)
+        FormTip.Dispose()
+    End Sub
+
+End Class

@@ -1,0 +1,53 @@
+' The tests share the program's settings, its database directory and its display.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs a test's body as the program runs: on a thread of its own (the forms' default instances
+''' belong to their thread), with a new, empty database and the default settings.
+''' </summary>
+Public Module Prostredi
+
+    Public Sub VProgramu(ByVal telo As Action)
+        Dim adresar As String = Path.Combine(Path.GetTempPath(), "evidence-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(adresar)
+        AppDomain.CurrentDomain.SetData("DataDirectory", adresar)
+        Global.Evidence_tiketu.My.MySettings.Default.Reset()
+        Dim chyba As Exception = Nothing
+        Dim vlakno As New Thread(Sub()
+                                     ' An error in an event handler reaches Application.ThreadException, not the caller.
+                                     Dim chybaOkna As ThreadExceptionEventHandler = Sub(s, e) chyba = If(chyba, e.Exception)
+                                     AddHandler Application.ThreadException, chybaOkna
+                                     Try
+                                         telo()
+                                     Catch ex As Exception
+                                         chyba = If(chyba, ex)
+                                     Finally
+                                         RemoveHandler Application.ThreadException, chybaOkna
+                                         For Each formular As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form))
+                                             formular.Dispose()
+                                         Next
+                                     End Try
+                                 End Sub)
+        vlakno.SetApartmentState(ApartmentState.STA)
+        vlakno.Start()
+        vlakno.Join()
+        If chyba IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(chyba).Throw()
+    End Sub
+
+    ''' <summary>The program's main window, opened as at the program's start.</summary>
+    Public Function Hlavni() As FormHlavni
+        Dim formular As FormHlavni = Global.Evidence_tiketu.My.MyProject.Forms.FormHlavni
+        formular.Show()
+        Return formular
+    End Function
+
+    ''' <summary>Does what a user would do in a dialog once it is shown.</summary>
+    Public Sub PriZobrazeni(ByVal formular As Form, ByVal akce As Action)
+        Dim obsluha As EventHandler = Nothing
+        obsluha = Sub(s, e)
+                      RemoveHandler formular.Shown, obsluha
+                      akce()
+                  End Sub
+        AddHandler formular.Shown, obsluha
+    End Sub
+End Module
