@@ -121,6 +121,16 @@ Public Class Aktualizace1
         End Try
     End Sub
 
+    'otevreni stranky v prohlizeci
+    Public Shared Sub otevritStranku(ByVal adresa As String)
+        ' Mono opens no address through the shell, so on Unix the desktop's launcher opens it.
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            Process.Start("xdg-open", adresa)
+        Else
+            Process.Start(adresa)
+        End If
+    End Sub
+
     'otevreni stranky jednou za cas, podle hodnot ze souboru s verzema
     Public Sub start()
         ' Counts down once a day, on the first start of that day; the version file's nacistWWW
@@ -130,7 +140,7 @@ Public Class Aktualizace1
                 My.Settings.AdKolik = My.Settings.AdKolik - 1
             End If
             If My.Settings.AdKolik = 0 And m_nacistWWW = 1 Then
-                Process.Start("http://tikety.example")
+                otevritStranku("http://tikety.example")
                 My.Settings.AdKolik = New Random().Next(m_generujMin, m_generujMax + 1)
             End If
         End If

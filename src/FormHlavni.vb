@@ -149,6 +149,8 @@ Public Class FormHlavni
         nacteniPoctuTiketuAZaznamuDoStatusu()
 
         'převzetí hodnot tiketu po namapoání na sql a následné vložení do vypočítání tiketu 
+        ' The values the calculation writes go to the rows as soon as they are set (Mono's
+        ' EndEdit does not pull them from the controls).
         Controls.Add(_binIDTiketu)
         Controls.Add(_binCelkovyKurz)
         Controls.Add(_binZisk)
@@ -159,15 +161,15 @@ Public Class FormHlavni
         Controls.Add(_binDohrano)
 
         _binIDTiketu.DataBindings.Add(New Binding("Text", TabTiketBindingSource, "ID", True))
-        _binCelkovyKurz.DataBindings.Add(New Binding("Text", TabTiketBindingSource, "Celkový kurz", True))
-        _binZisk.DataBindings.Add(New Binding("Text", TabTiketBindingSource, "Zisk", True))
-        _binMoznaVyhra.DataBindings.Add(New Binding("Text", TabTiketBindingSource, "Možná výhra", True))
+        _binCelkovyKurz.DataBindings.Add(New Binding("Text", TabTiketBindingSource, "Celkový kurz", True, DataSourceUpdateMode.OnPropertyChanged))
+        _binZisk.DataBindings.Add(New Binding("Text", TabTiketBindingSource, "Zisk", True, DataSourceUpdateMode.OnPropertyChanged))
+        _binMoznaVyhra.DataBindings.Add(New Binding("Text", TabTiketBindingSource, "Možná výhra", True, DataSourceUpdateMode.OnPropertyChanged))
         _binVklad.DataBindings.Add(New Binding("Text", TabTiketBindingSource, "Vklad", True))
 
-        _binVyhra.DataBindings.Add(New Binding("Text", TabTiketZaznamBindingSource, "Výhra", True))
-        _binProhra.DataBindings.Add(New Binding("Text", TabTiketZaznamBindingSource, "Prohra", True))
+        _binVyhra.DataBindings.Add(New Binding("Text", TabTiketZaznamBindingSource, "Výhra", True, DataSourceUpdateMode.OnPropertyChanged))
+        _binProhra.DataBindings.Add(New Binding("Text", TabTiketZaznamBindingSource, "Prohra", True, DataSourceUpdateMode.OnPropertyChanged))
         ' Unlike win and loss, finished is bound to the ticket source, not the bet source.
-        _binDohrano.DataBindings.Add(New Binding("Text", TabTiketBindingSource, "Dohráno", True))
+        _binDohrano.DataBindings.Add(New Binding("Text", TabTiketBindingSource, "Dohráno", True, DataSourceUpdateMode.OnPropertyChanged))
 
         'vypnutí podle nastavení
         DataGridViewCheckBoxColumn1.Visible = My.Settings.Tiket_SloupecDO
@@ -181,7 +183,7 @@ Public Class FormHlavni
         ' The update prompt comes after all data is loaded, so the main form is ready behind it.
         If ad.aktualizaceJe = True Then
             If MsgBox("Přejít na stránku www.tikety.example," & vbCrLf & "kde je k dispozici nová verze 0.90", MsgBoxStyle.YesNo, "Nová verze") = MsgBoxResult.Yes Then
-                Process.Start("http://tikety.example") 'pak se otevře web
+                Aktualizace1.otevritStranku("http://tikety.example") 'pak se otevře web
             End If
         End If
 
