@@ -72,6 +72,7 @@ Partial Public Class DataSetEvidenceTiketu
             Me.columnID.AutoIncrement = true
             Me.columnID.AllowDBNull = false
             Me.columnID.Unique = true
+            Me.columnZobrazit.DefaultValue = CType(false,Boolean)
             Me.columnSoutěž.MaxLength = 20
             Me.columnPoznámka.MaxLength = 536870910
         End Sub
@@ -368,6 +369,7 @@ Partial Public Class DataSetEvidenceTiketu
             Me.columnID.AutoIncrement = true
             Me.columnID.AllowDBNull = false
             Me.columnID.Unique = true
+            Me.columnZobrazit.DefaultValue = CType(false,Boolean)
             Me.columnStát.MaxLength = 20
             Me.columnPoznámka.MaxLength = 536870910
         End Sub

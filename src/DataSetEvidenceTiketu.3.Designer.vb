@@ -95,6 +95,7 @@ Partial Public Class DataSetEvidenceTiketu
             Me.columnID.AutoIncrement = true
             Me.columnID.AllowDBNull = false
             Me.columnID.Unique = true
+            Me.columnZobrazit.DefaultValue = CType(false,Boolean)
             Me.columnLiga.MaxLength = 30
             Me.columnPoznámka.MaxLength = 536870910
         End Sub
@@ -388,6 +389,7 @@ Partial Public Class DataSetEvidenceTiketu
             Me.columnID.AutoIncrement = true
             Me.columnID.AllowDBNull = false
             Me.columnID.Unique = true
+            Me.columnZobrazit.DefaultValue = CType(false,Boolean)
             Me.columnSázková_kancelář.MaxLength = 20
             Me.columnwww.MaxLength = 50
             Me.columnPoznámka.MaxLength = 536870910

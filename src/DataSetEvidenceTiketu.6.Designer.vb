@@ -237,6 +237,7 @@ Partial Public Class DataSetEvidenceTiketu
             Me.columnID.AutoIncrement = true
             Me.columnID.AllowDBNull = false
             Me.columnID.Unique = true
+            Me.columnZobrazit.DefaultValue = CType(false,Boolean)
             Me.columnTyp_sázky.MaxLength = 20
             Me.columnPoznámka.MaxLength = 536870910
         End Sub

@@ -200,6 +200,7 @@ Partial Public Class DataSetEvidenceTiketu
             Me.columnID.AutoIncrement = true
             Me.columnID.AllowDBNull = false
             Me.columnID.Unique = true
+            Me.columnZobrazit.DefaultValue = CType(false,Boolean)
             ' A longer value is rejected with an exception.
             Me.columnSběrna.MaxLength = 20
             Me.columnPoznámka.MaxLength = 536870910
@@ -517,6 +518,7 @@ Partial Public Class DataSetEvidenceTiketu
             Me.columnID.AutoIncrement = true
             Me.columnID.AllowDBNull = false
             Me.columnID.Unique = true
+            Me.columnZobrazit.DefaultValue = CType(false,Boolean)
             ' A Série longer than 20 characters is rejected with an exception.
             Me.columnSérie.MaxLength = 20
             Me.columnPoznámka.MaxLength = 536870910

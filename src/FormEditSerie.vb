@@ -14,6 +14,7 @@ Public Class FormEditSerie
     End Sub
 
     Private Sub FormEditSerie_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ZapisovatHned(Me)
         Me.TabSerieTableAdapter.Fill(Me.DataSetEvidenceTiketu.tabSerie)
         '############################################# Naplnìní TOOLSTRIP
         Me.nacteniPoctuzaznamu()
@@ -38,7 +39,7 @@ Public Class FormEditSerie
 
     Private Sub ToolStripButton_Novy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton_Novy.Click
         'Pøidá do tabSerie prázdné pole
-        TabSerieBindingSource.AddNew()
+        NovyRadek(TabSerieBindingSource)
         '############################################# Naplnìní TOOLSTRIP
         Me.nacteniPoctuzaznamu()
     End Sub

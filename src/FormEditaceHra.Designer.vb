@@ -347,7 +347,7 @@ Partial Class FormEditaceHra
         '
         'CheckBox2
         '
-        Me.CheckBox2.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TabHraStátLigaBindingSource, "Zobrazit", True))
+        Me.CheckBox2.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.TabHraStátLigaBindingSource, "Zobrazit", True))
         Me.CheckBox2.Location = New System.Drawing.Point(238, 314)
         Me.CheckBox2.Name = "CheckBox2"
         Me.CheckBox2.Size = New System.Drawing.Size(20, 24)
@@ -355,7 +355,7 @@ Partial Class FormEditaceHra
         '
         'CheckBox1
         '
-        Me.CheckBox1.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TabHraStátBindingSource, "Zobrazit", True))
+        Me.CheckBox1.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.TabHraStátBindingSource, "Zobrazit", True))
         Me.CheckBox1.Location = New System.Drawing.Point(238, 178)
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.Size = New System.Drawing.Size(20, 24)
@@ -363,7 +363,7 @@ Partial Class FormEditaceHra
         '
         'CheckBox_Zobrazit
         '
-        Me.CheckBox_Zobrazit.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TabHraBindingSource, "Zobrazit", True))
+        Me.CheckBox_Zobrazit.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.TabHraBindingSource, "Zobrazit", True))
         Me.CheckBox_Zobrazit.Location = New System.Drawing.Point(238, 43)
         Me.CheckBox_Zobrazit.Name = "CheckBox_Zobrazit"
         Me.CheckBox_Zobrazit.Size = New System.Drawing.Size(20, 24)

@@ -19,6 +19,7 @@ Public Class FormEditaceHra
         Me.TabHraStátLigaTableAdapter.Update(Me.DataSetEvidenceTiketu.tabHraStátLiga)
     End Sub
     Private Sub FormEditaceHra_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ZapisovatHned(Me)
         NavazatNaRelaci(Me.TabHraStátBindingSource, "tabHratabHraStát")
         NavazatNaRelaci(Me.TabHraStátLigaBindingSource, "tabHraStáttabHraStátLiga")
         ' The country and league grids show only rows related to the selected parent row.
@@ -28,18 +29,18 @@ Public Class FormEditaceHra
 
     End Sub
     Private Sub ToolStripSoutez_Novy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripSoutez_Novy.Click
-        Me.TabHraBindingSource.AddNew()
+        NovyRadek(Me.TabHraBindingSource)
     End Sub
 
     Private Sub ToolStripStat_Novy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripStat_Novy.Click
         ' This source follows the tabHratabHraStát relation, so the new country belongs to the
         ' selected competition.
-        Me.TabHraStátBindingSource.AddNew()
+        NovyRadek(Me.TabHraStátBindingSource)
 
     End Sub
 
     Private Sub ToolStripLiga_Novy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripLiga_Novy.Click
-        Me.TabHraStátLigaBindingSource.AddNew()
+        NovyRadek(Me.TabHraStátLigaBindingSource)
 
     End Sub
 

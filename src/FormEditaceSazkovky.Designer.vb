@@ -241,7 +241,7 @@ Partial Class FormEditaceSazkovky
         '
         'CheckBox1
         '
-        Me.CheckBox1.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TabSazkovaKancelarSbernaBindingSource, "Zobrazit", True))
+        Me.CheckBox1.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.TabSazkovaKancelarSbernaBindingSource, "Zobrazit", True))
         Me.CheckBox1.Location = New System.Drawing.Point(238, 236)
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.Size = New System.Drawing.Size(20, 24)
@@ -249,7 +249,7 @@ Partial Class FormEditaceSazkovky
         '
         'CheckBox_Zobrazit
         '
-        Me.CheckBox_Zobrazit.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TabSazkovaKancelarBindingSource, "Zobrazit", True))
+        Me.CheckBox_Zobrazit.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.TabSazkovaKancelarBindingSource, "Zobrazit", True))
         Me.CheckBox_Zobrazit.Location = New System.Drawing.Point(238, 84)
         Me.CheckBox_Zobrazit.Name = "CheckBox_Zobrazit"
         Me.CheckBox_Zobrazit.Size = New System.Drawing.Size(20, 24)

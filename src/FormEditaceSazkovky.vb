@@ -16,6 +16,7 @@ Public Class FormEditaceSazkovky
     End Sub
 
     Private Sub FormEditaceSazkovky_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ZapisovatHned(Me)
         NavazatNaRelaci(Me.TabSazkovaKancelarSbernaBindingSource, "tabSazkovaKancelartabSazkovaKancelarSberna")
         Me.TabSazkovaKancelarTableAdapter.Fill(Me.DataSetEvidenceTiketu.tabSazkovaKancelar)
         Me.TabSazkovaKancelarSbernaTableAdapter.Fill(Me.DataSetEvidenceTiketu.tabSazkovaKancelarSberna)
@@ -29,13 +30,13 @@ Public Class FormEditaceSazkovky
     End Sub
 
     Private Sub ToolStripButton_Novy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton_Novy.Click
-        Me.TabSazkovaKancelarBindingSource.AddNew()
+        NovyRadek(Me.TabSazkovaKancelarBindingSource)
     End Sub
 
     Private Sub ToolStripSverna_Novy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripSverna_Novy.Click
         ' The branch source follows the office relation, so a new branch belongs to the selected
         ' office.
-        Me.TabSazkovaKancelarSbernaBindingSource.AddNew()
+        NovyRadek(Me.TabSazkovaKancelarSbernaBindingSource)
     End Sub
 
     Private Sub ToolStripSverna_Delete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripSverna_Delete.Click

@@ -149,8 +149,6 @@ Public Class FormHlavni
         nacteniPoctuTiketuAZaznamuDoStatusu()
 
         'převzetí hodnot tiketu po namapoání na sql a následné vložení do vypočítání tiketu 
-        ' The values the calculation writes go to the rows as soon as they are set (Mono's
-        ' EndEdit does not pull them from the controls).
         Controls.Add(_binIDTiketu)
         Controls.Add(_binCelkovyKurz)
         Controls.Add(_binZisk)
@@ -161,15 +159,16 @@ Public Class FormHlavni
         Controls.Add(_binDohrano)
 
         _binIDTiketu.DataBindings.Add(New Binding("Text", TabTiketBindingSource, "ID", True))
-        _binCelkovyKurz.DataBindings.Add(New Binding("Text", TabTiketBindingSource, "Celkový kurz", True, DataSourceUpdateMode.OnPropertyChanged))
-        _binZisk.DataBindings.Add(New Binding("Text", TabTiketBindingSource, "Zisk", True, DataSourceUpdateMode.OnPropertyChanged))
-        _binMoznaVyhra.DataBindings.Add(New Binding("Text", TabTiketBindingSource, "Možná výhra", True, DataSourceUpdateMode.OnPropertyChanged))
+        _binCelkovyKurz.DataBindings.Add(New Binding("Text", TabTiketBindingSource, "Celkový kurz", True))
+        _binZisk.DataBindings.Add(New Binding("Text", TabTiketBindingSource, "Zisk", True))
+        _binMoznaVyhra.DataBindings.Add(New Binding("Text", TabTiketBindingSource, "Možná výhra", True))
         _binVklad.DataBindings.Add(New Binding("Text", TabTiketBindingSource, "Vklad", True))
 
-        _binVyhra.DataBindings.Add(New Binding("Text", TabTiketZaznamBindingSource, "Výhra", True, DataSourceUpdateMode.OnPropertyChanged))
-        _binProhra.DataBindings.Add(New Binding("Text", TabTiketZaznamBindingSource, "Prohra", True, DataSourceUpdateMode.OnPropertyChanged))
+        _binVyhra.DataBindings.Add(New Binding("Text", TabTiketZaznamBindingSource, "Výhra", True))
+        _binProhra.DataBindings.Add(New Binding("Text", TabTiketZaznamBindingSource, "Prohra", True))
         ' Unlike win and loss, finished is bound to the ticket source, not the bet source.
-        _binDohrano.DataBindings.Add(New Binding("Text", TabTiketBindingSource, "Dohráno", True, DataSourceUpdateMode.OnPropertyChanged))
+        _binDohrano.DataBindings.Add(New Binding("Text", TabTiketBindingSource, "Dohráno", True))
+        ZapisovatHned(Me)
 
         'vypnutí podle nastavení
         DataGridViewCheckBoxColumn1.Visible = My.Settings.Tiket_SloupecDO

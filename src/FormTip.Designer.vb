@@ -152,7 +152,7 @@ Partial Class FormTip
         '
         'CheckBox_Zobrazit
         '
-        Me.CheckBox_Zobrazit.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TabTipBindingSource, "Zobrazit", True))
+        Me.CheckBox_Zobrazit.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.TabTipBindingSource, "Zobrazit", True))
         Me.CheckBox_Zobrazit.Location = New System.Drawing.Point(238, 50)
         Me.CheckBox_Zobrazit.Name = "CheckBox_Zobrazit"
         Me.CheckBox_Zobrazit.Size = New System.Drawing.Size(20, 24)

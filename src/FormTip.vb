@@ -19,6 +19,7 @@ Public Class FormTip
         Me.ToolStripZaznam_Soucet.Text = "z " & TabTipBindingSource.Count()
     End Sub
     Private Sub FormTip_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ZapisovatHned(Me)
         Me.TabTipTableAdapter.Fill(Me.DataSetEvidenceTiketu.tabTip)
         nacteniPoctuzaznamu()
 
@@ -32,7 +33,7 @@ Public Class FormTip
     End Sub
 
     Private Sub ToolStripButton_Novy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton_Novy.Click
-        TabTipBindingSource.AddNew()
+        NovyRadek(TabTipBindingSource)
         nacteniPoctuzaznamu()
     End Sub
 

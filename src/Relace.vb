@@ -9,6 +9,10 @@ Module Relace
         Dim master As BindingSource = detail.DataSource
         Dim relace As DataRelation = CType(master.List, DataView).Table.DataSet.Relations(nazevRelace)
         Dim obnovit As EventHandler = Sub(sender, e)
+                                          ' A row added to the detail is kept before it shows other rows, and a
+                                          ' row added to the master is kept so that its children get its key.
+                                          detail.EndEdit()
+                                          master.EndEdit()
                                           If master.Count = 0 Then
                                               detail.DataSource = New DataView(relace.ChildTable, "1 = 0", "", DataViewRowState.CurrentRows)
                                           Else
@@ -18,5 +22,30 @@ Module Relace
         detail.DataMember = ""
         obnovit(master, EventArgs.Empty)
         AddHandler master.CurrentChanged, obnovit
+        ' Mono moves no position when the first row is added or the rows are loaded.
+        AddHandler master.ListChanged, Sub(sender, e)
+                                           If e.ListChangedType <> ComponentModel.ListChangedType.ItemChanged Then obnovit(sender, e)
+                                       End Sub
+    End Sub
+
+    ''' <summary>
+    ''' Mono's CurrencyManager takes no value from the bound fields when an edit ends or the
+    ''' position moves, as .NET's does, so the fields of the form write each change at once.
+    ''' </summary>
+    Public Sub ZapisovatHned(ByVal prvek As Control)
+        For Each vazba As Binding In prvek.DataBindings
+            vazba.DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged
+        Next
+        For Each vnoreny As Control In prvek.Controls
+            ZapisovatHned(vnoreny)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Adds a new row and makes it the current one, as .NET's AddNew does; Mono's AddNew leaves
+    ''' the position where it was, so the bound fields would edit another row.
+    ''' </summary>
+    Public Sub NovyRadek(ByVal zdroj As BindingSource)
+        zdroj.Position = zdroj.IndexOf(zdroj.AddNew())
     End Sub
 End Module

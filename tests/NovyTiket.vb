@@ -39,4 +39,75 @@ Public Class NovyTiket
                       Assert.Equal("1/0", okno.ToolStripStatus_PocetZaznamu.Text)
                   End Sub)
     End Sub
+
+    Private Shared Function Texty(ByVal seznam As ComboBox) As String()
+        Return seznam.Items.Cast(Of Object)().Select(Function(polozka) seznam.GetItemText(polozka)).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub EditorSeriiPridavaMazeProchaziAUkladaPriZavreni()
+        VProgramu(Sub()
+                      Dim okno = Hlavni()
+                      Dim tiket = Global.Evidence_tiketu.My.MyProject.Forms.FormNovyTiket
+                      Dim serie = Global.Evidence_tiketu.My.MyProject.Forms.FormEditSerie
+                      PriZobrazeni(serie, Sub()
+                                              For Each nazev In {"S1", "S2", "S3"}
+                                                  serie.ToolStripButton_Novy.PerformClick()
+                                                  serie.TextBox_Serie.Text = nazev
+                                                  serie.CheckBox_Zobrazit.Checked = True
+                                              Next
+                                              Assert.Equal("z 3", serie.ToolStripZaznam_Soucet.Text)
+                                              serie.ToolStripZaznam_MoveFirst.PerformClick()
+                                              Assert.Equal("1", serie.ToolStripZaznam_Aktualni.Text)
+                                              serie.ToolStripZaznam_DalsiZaznam.PerformClick()
+                                              serie.ToolStripButton_Delete.PerformClick()
+                                              Assert.Equal("z 2", serie.ToolStripZaznam_Soucet.Text)
+                                              serie.Close()
+                                          End Sub)
+                      PriZobrazeni(tiket, Sub()
+                                              tiket.Button3.PerformClick()
+                                              Assert.Equal({"S1", "S3"}, Texty(tiket.ComboBox_Serie))
+                                              tiket.Button5.PerformClick()
+                                          End Sub)
+                      okno.ToolStrip_NovyTiket.PerformClick()
+                      Dim ulozene As New DataSetEvidenceTiketu.tabSerieDataTable()
+                      Call New DataSetEvidenceTiketuTableAdapters.tabSerieTableAdapter().Fill(ulozene)
+                      Assert.Equal({"S1", "S3"}, ulozene.Cast(Of DataSetEvidenceTiketu.tabSerieRow)().Select(Function(r) r.Série).ToArray())
+                      Assert.Equal(0, okno.TabTiketBindingSource.Count)
+                  End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SbernaZustavaPodSvouKancelari()
+        VProgramu(Sub()
+                      Dim okno = Hlavni()
+                      Dim tiket = Global.Evidence_tiketu.My.MyProject.Forms.FormNovyTiket
+                      Dim sazkovky = Global.Evidence_tiketu.My.MyProject.Forms.FormEditaceSazkovky
+                      PriZobrazeni(sazkovky, Sub()
+                                                 For Each nazev In {"K1", "K2"}
+                                                     sazkovky.ToolStripButton_Novy.PerformClick()
+                                                     sazkovky.Sázková_kancelářTextBox.Text = nazev
+                                                     sazkovky.CheckBox_Zobrazit.Checked = True
+                                                     sazkovky.ToolStripSverna_Novy.PerformClick()
+                                                     sazkovky.TextBox2.Text = "Sběrna " & nazev
+                                                     sazkovky.CheckBox1.Checked = True
+                                                 Next
+                                                 sazkovky.Close()
+                                             End Sub)
+                      PriZobrazeni(tiket, Sub()
+                                              tiket.Button_EditaceSazkovky.PerformClick()
+                                              Assert.Equal({"K1", "K2"}, Texty(tiket.ComboBox_SazkovaKancelar))
+                                              tiket.ComboBox_SazkovaKancelar.SelectedIndex = 1
+                                              Assert.Equal({"Sběrna K2"}, Texty(tiket.ComboBox_Sberna))
+                                              tiket.Button5.PerformClick()
+                                          End Sub)
+                      okno.ToolStrip_NovyTiket.PerformClick()
+                      Dim ulozene As New DataSetEvidenceTiketu()
+                      Call New DataSetEvidenceTiketuTableAdapters.tabSazkovaKancelarTableAdapter().Fill(ulozene.tabSazkovaKancelar)
+                      Call New DataSetEvidenceTiketuTableAdapters.tabSazkovaKancelarSbernaTableAdapter().Fill(ulozene.tabSazkovaKancelarSberna)
+                      For Each kancelar As DataSetEvidenceTiketu.tabSazkovaKancelarRow In ulozene.tabSazkovaKancelar
+                          Assert.Equal({"Sběrna " & kancelar.Sázková_kancelář}, kancelar.GettabSazkovaKancelarSbernaRows().Select(Function(r) r.Sběrna).ToArray())
+                      Next
+                  End Sub)
+    End Sub
 End Class
