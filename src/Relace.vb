@@ -13,6 +13,8 @@ Module Relace
                                           ' row added to the master is kept so that its children get its key.
                                           detail.EndEdit()
                                           master.EndEdit()
+                                          ' Mono's DataGridView keeps the old position for the new rows.
+                                          detail.Position = 0
                                           If master.Count = 0 Then
                                               detail.DataSource = New DataView(relace.ChildTable, "1 = 0", "", DataViewRowState.CurrentRows)
                                           Else
