@@ -1,0 +1,184 @@
+Public Class NovyZaznam
+
+    <Fact>
+    Public Sub NoveZaznamyPrepocitajiTiket()
+        VProgramu(Sub()
+                      Call New DataSetEvidenceTiketuTableAdapters.tabTiketTableAdapter().Insert(Now.Date, "Tiket č. 1", 0, 100, 0, 0, False, False, Nothing, Nothing, Nothing, "AKO", False, "")
+                      Dim okno = Hlavni()
+                      PridatZaznamy(okno, 1.5D, 2D)
+
+                      Assert.Equal(2, okno.TabTiketZaznamBindingSource.Count)
+                      Assert.Equal("z 2", okno.ToolStripZaznam_SoucetZaznamu.Text)
+                      Assert.Equal("1/2", okno.ToolStripStatus_PocetZaznamu.Text)
+                      Dim tiket = okno.DataSetEvidenceTiketu.tabTiket(0)
+                      Assert.Equal({3.0, 200.0, 0.0}, {tiket.Celkový_kurz, tiket.Možná_výhra, tiket.Zisk})
+                      Assert.False(tiket.Dohráno)
+                      Dim ulozeny = UlozenyTiket()
+                      Assert.Equal({3.0, 200.0, 0.0}, {ulozeny.Celkový_kurz, ulozeny.Možná_výhra, ulozeny.Zisk})
+                  End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SoutezStatALigaZEditoruSeNabizejiVNovemZaznamu()
+        VProgramu(Sub()
+                      Call New DataSetEvidenceTiketuTableAdapters.tabTiketTableAdapter().Insert(Now.Date, "Tiket č. 1", 0, 100, 0, 0, False, False, Nothing, Nothing, Nothing, "AKO", False, "")
+                      Dim okno = Hlavni()
+                      Dim nabidka As New List(Of String)
+                      VNovemZaznamu(okno, Sub(zaznam)
+                                              VEditoruHry(zaznam, Sub(editor)
+                                                                      editor.ToolStripSoutez_Novy.PerformClick()
+                                                                      Vyplnit(editor.Sázková_kancelářTextBox, editor.CheckBox_Zobrazit, "Fotbal")
+                                                                      editor.ToolStripStat_Novy.PerformClick()
+                                                                      Vyplnit(editor.TextBox2, editor.CheckBox1, "Anglie")
+                                                                      editor.ToolStripLiga_Novy.PerformClick()
+                                                                      Vyplnit(editor.TextBox4, editor.CheckBox2, "Premier League")
+                                                                  End Sub)
+                                              nabidka.AddRange({zaznam.ComboBox_Hra, zaznam.ComboBox_Zeme, zaznam.ComboBox_Liga}.Select(Function(seznam) String.Join(",", seznam.Items.Cast(Of Object).Select(Function(polozka) seznam.GetItemText(polozka)))))
+                                          End Sub)
+
+                      Assert.Equal({"Fotbal", "Anglie", "Premier League"}, nabidka)
+                      Dim data As New DataSetEvidenceTiketu()
+                      Call New DataSetEvidenceTiketuTableAdapters.tabHraTableAdapter().Fill(data.tabHra)
+                      Call New DataSetEvidenceTiketuTableAdapters.tabHraStátTableAdapter().Fill(data.tabHraStát)
+                      Call New DataSetEvidenceTiketuTableAdapters.tabHraStátLigaTableAdapter().Fill(data.tabHraStátLiga)
+                      Assert.Equal({1, 1, 1}, {data.tabHra.Count, data.tabHraStát.Count, data.tabHraStátLiga.Count})
+                      Assert.Equal(data.tabHra(0).ID, data.tabHraStát(0).ID_hra)
+                      Assert.Equal(data.tabHraStát(0).ID, data.tabHraStátLiga(0).ID_stát)
+                      ' Closing the new bet form with its cancel button adds no bet.
+                      Assert.Equal("1/0", okno.ToolStripStatus_PocetZaznamu.Text)
+                  End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SmazanaSoutezSeUlozi()
+        VProgramu(Sub()
+                      Call New DataSetEvidenceTiketuTableAdapters.tabTiketTableAdapter().Insert(Now.Date, "Tiket č. 1", 0, 100, 0, 0, False, False, Nothing, Nothing, Nothing, "AKO", False, "")
+                      Dim hry As New DataSetEvidenceTiketu.tabHraDataTable()
+                      hry.AddtabHraRow("Fotbal", True, "")
+                      hry.AddtabHraRow("Hokej", True, "")
+                      Call New DataSetEvidenceTiketuTableAdapters.tabHraTableAdapter().Update(hry)
+                      Dim okno = Hlavni()
+                      Dim zbyva As New List(Of String)
+                      VNovemZaznamu(okno, Sub(zaznam)
+                                              VEditoruHry(zaznam, Sub(editor) editor.ToolStripSoutez_Delete.PerformClick())
+                                              VEditoruHry(zaznam, Sub(editor) zbyva.AddRange(editor.DataSetEvidenceTiketu.tabHra.Rows.Cast(Of DataRow).Select(Function(radek) CStr(radek("Soutěž")))))
+                                          End Sub)
+
+                      Assert.Equal({"Hokej"}, zbyva)
+                  End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ZemeALigySeNabizejiJenKVybraneZobrazeneSoutezi()
+        VProgramu(Sub()
+                      Call New DataSetEvidenceTiketuTableAdapters.tabTiketTableAdapter().Insert(Now.Date, "Tiket č. 1", 0, 100, 0, 0, False, False, Nothing, Nothing, Nothing, "AKO", False, "")
+                      Dim data As New DataSetEvidenceTiketu()
+                      Dim fotbal = data.tabHra.AddtabHraRow("Fotbal", True, "")
+                      Dim hokej = data.tabHra.AddtabHraRow("Hokej", True, "")
+                      data.tabHra.AddtabHraRow("Skrytá", False, "")
+                      data.tabHraStátLiga.AddtabHraStátLigaRow(data.tabHraStát.AddtabHraStátRow(fotbal, "Anglie", True, ""), "Premier League", True, "")
+                      data.tabHraStátLiga.AddtabHraStátLigaRow(data.tabHraStát.AddtabHraStátRow(hokej, "Česko", True, ""), "Extraliga", True, "")
+                      Call New DataSetEvidenceTiketuTableAdapters.tabHraTableAdapter().Update(data.tabHra)
+                      Call New DataSetEvidenceTiketuTableAdapters.tabHraStátTableAdapter().Update(data.tabHraStát)
+                      Call New DataSetEvidenceTiketuTableAdapters.tabHraStátLigaTableAdapter().Update(data.tabHraStátLiga)
+
+                      Dim okno = Hlavni()
+                      Dim nabidka As New List(Of String)
+                      VNovemZaznamu(okno, Sub(zaznam)
+                                              nabidka.Add(zaznam.ComboBox_Hra.Items.Count & ":" & zaznam.ComboBox_Zeme.Text & "/" & zaznam.ComboBox_Liga.Text)
+                                              zaznam.ComboBox_Hra.SelectedIndex = 1
+                                              nabidka.Add(zaznam.ComboBox_Hra.Text & ":" & zaznam.ComboBox_Zeme.Items.Count & ":" & zaznam.ComboBox_Zeme.Text & "/" & zaznam.ComboBox_Liga.Text)
+                                          End Sub)
+
+                      Assert.Equal({"2:Anglie/Premier League", "Hokej:1:Česko/Extraliga"}, nabidka)
+                  End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TipyZEditoruSeUlozyANabizejiVNovemZaznamu()
+        VProgramu(Sub()
+                      Call New DataSetEvidenceTiketuTableAdapters.tabTiketTableAdapter().Insert(Now.Date, "Tiket č. 1", 0, 100, 0, 0, False, False, Nothing, Nothing, Nothing, "AKO", False, "")
+                      Dim okno = Hlavni()
+                      Dim stavy As New List(Of String)
+                      Dim nabidka As String = Nothing
+                      VNovemZaznamu(okno, Sub(zaznam)
+                                              Dim editor = Global.Evidence_tiketu.My.MyProject.Forms.FormTip
+                                              PriZobrazeni(editor, Sub()
+                                                                       Try
+                                                                           For Each tip In {"1", "2"}
+                                                                               editor.ToolStripButton_Novy.PerformClick()
+                                                                               Vyplnit(editor.TextBox_Serie, editor.CheckBox_Zobrazit, tip)
+                                                                           Next
+                                                                           stavy.Add(editor.ToolStripZaznam_Aktualni.Text & " " & editor.ToolStripZaznam_Soucet.Text)
+                                                                           editor.ToolStripZaznam_MoveFirst.PerformClick()
+                                                                           stavy.Add(editor.ToolStripZaznam_Aktualni.Text & " " & editor.ToolStripZaznam_Soucet.Text)
+                                                                           editor.ToolStripButton_Delete.PerformClick()
+                                                                           stavy.Add(editor.ToolStripZaznam_Aktualni.Text & " " & editor.ToolStripZaznam_Soucet.Text)
+                                                                       Finally
+                                                                           editor.Close()
+                                                                       End Try
+                                                                   End Sub)
+                                              zaznam.Button_EditaceTip.PerformClick()
+                                              nabidka = String.Join(",", zaznam.ComboBox_Tip.Items.Cast(Of Object).Select(Function(polozka) zaznam.ComboBox_Tip.GetItemText(polozka)))
+                                          End Sub)
+
+                      Assert.Equal({"2 z 2", "1 z 2", "1 z 1"}, stavy)
+                      Assert.Equal("2", nabidka)
+                      Dim tipy As New DataSetEvidenceTiketu.tabTipDataTable()
+                      Call New DataSetEvidenceTiketuTableAdapters.tabTipTableAdapter().Fill(tipy)
+                      Assert.Equal(1, tipy.Count)
+                      Assert.Equal("2", tipy(0).Tip)
+                  End Sub)
+    End Sub
+
+    ''' <summary>Adds one bet per odds through the main window's button and the new bet form.</summary>
+    Private Sub PridatZaznamy(ByVal okno As FormHlavni, ByVal ParamArray kurzy() As Decimal)
+        For Each kurz In kurzy
+            Dim zaznam = Global.Evidence_tiketu.My.MyProject.Forms.FormNovyZaznam
+            PriZobrazeni(zaznam, Sub()
+                                     zaznam.NumericUpDown_Kurz.Value = kurz
+                                     zaznam.Button1.PerformClick()
+                                 End Sub)
+            okno.ToolStrip_NovyZaznam.PerformClick()
+        Next
+    End Sub
+
+    ''' <summary>Opens the new bet form from the main window, does the action in it and cancels it.</summary>
+    Private Sub VNovemZaznamu(ByVal okno As FormHlavni, ByVal akce As Action(Of FormNovyZaznam))
+        Dim zaznam = Global.Evidence_tiketu.My.MyProject.Forms.FormNovyZaznam
+        PriZobrazeni(zaznam, Sub()
+                                 Try
+                                     akce(zaznam)
+                                 Finally
+                                     zaznam.Button2.PerformClick()
+                                 End Try
+                             End Sub)
+        okno.ToolStrip_NovyZaznam.PerformClick()
+    End Sub
+
+    ''' <summary>Opens the competition editor from the new bet form, does the action in it and closes it.</summary>
+    Private Sub VEditoruHry(ByVal zaznam As FormNovyZaznam, ByVal akce As Action(Of FormEditaceHra))
+        Dim editor = Global.Evidence_tiketu.My.MyProject.Forms.FormEditaceHra
+        PriZobrazeni(editor, Sub()
+                                 Try
+                                     akce(editor)
+                                 Finally
+                                     editor.Close()
+                                 End Try
+                             End Sub)
+        zaznam.Button_EditaceHra.PerformClick()
+    End Sub
+
+    ''' <summary>Types a name into the editor's box of the current row and ticks its "show".</summary>
+    Private Sub Vyplnit(ByVal nazev As TextBox, ByVal zobrazit As CheckBox, ByVal hodnota As String)
+        nazev.Text = hodnota
+        zobrazit.Checked = True
+    End Sub
+
+    Private Function UlozenyTiket() As DataSetEvidenceTiketu.tabTiketRow
+        Dim tikety As New DataSetEvidenceTiketu.tabTiketDataTable()
+        Call New DataSetEvidenceTiketuTableAdapters.tabTiketTableAdapter().Fill(tikety, "%")
+        Assert.Equal(1, tikety.Count)
+        Return tikety(0)
+    End Function
+End Class
