@@ -40,10 +40,6 @@ Public Class NovyTiket
                   End Sub)
     End Sub
 
-    Private Shared Function Texty(ByVal seznam As ComboBox) As String()
-        Return seznam.Items.Cast(Of Object)().Select(Function(polozka) seznam.GetItemText(polozka)).ToArray()
-    End Function
-
     <Fact>
     Public Sub EditorSeriiPridavaMazeProchaziAUkladaPriZavreni()
         VProgramu(Sub()

@@ -3,7 +3,7 @@ Public Class NovyZaznam
     <Fact>
     Public Sub NoveZaznamyPrepocitajiTiket()
         VProgramu(Sub()
-                      Call New DataSetEvidenceTiketuTableAdapters.tabTiketTableAdapter().Insert(Now.Date, "Tiket č. 1", 0, 100, 0, 0, False, False, Nothing, Nothing, Nothing, "AKO", False, "")
+                      VlozitTiket()
                       Dim okno = Hlavni()
                       PridatZaznamy(okno, 1.5D, 2D)
 
@@ -21,7 +21,7 @@ Public Class NovyZaznam
     <Fact>
     Public Sub SoutezStatALigaZEditoruSeNabizejiVNovemZaznamu()
         VProgramu(Sub()
-                      Call New DataSetEvidenceTiketuTableAdapters.tabTiketTableAdapter().Insert(Now.Date, "Tiket č. 1", 0, 100, 0, 0, False, False, Nothing, Nothing, Nothing, "AKO", False, "")
+                      VlozitTiket()
                       Dim okno = Hlavni()
                       Dim nabidka As New List(Of String)
                       VNovemZaznamu(okno, Sub(zaznam)
@@ -33,7 +33,7 @@ Public Class NovyZaznam
                                                                       editor.ToolStripLiga_Novy.PerformClick()
                                                                       Vyplnit(editor.TextBox4, editor.CheckBox2, "Premier League")
                                                                   End Sub)
-                                              nabidka.AddRange({zaznam.ComboBox_Hra, zaznam.ComboBox_Zeme, zaznam.ComboBox_Liga}.Select(Function(seznam) String.Join(",", seznam.Items.Cast(Of Object).Select(Function(polozka) seznam.GetItemText(polozka)))))
+                                              nabidka.AddRange({zaznam.ComboBox_Hra, zaznam.ComboBox_Zeme, zaznam.ComboBox_Liga}.Select(Function(seznam) String.Join(",", Texty(seznam))))
                                           End Sub)
 
                       Assert.Equal({"Fotbal", "Anglie", "Premier League"}, nabidka)
@@ -52,7 +52,7 @@ Public Class NovyZaznam
     <Fact>
     Public Sub SmazanaSoutezSeUlozi()
         VProgramu(Sub()
-                      Call New DataSetEvidenceTiketuTableAdapters.tabTiketTableAdapter().Insert(Now.Date, "Tiket č. 1", 0, 100, 0, 0, False, False, Nothing, Nothing, Nothing, "AKO", False, "")
+                      VlozitTiket()
                       Dim hry As New DataSetEvidenceTiketu.tabHraDataTable()
                       hry.AddtabHraRow("Fotbal", True, "")
                       hry.AddtabHraRow("Hokej", True, "")
@@ -71,7 +71,7 @@ Public Class NovyZaznam
     <Fact>
     Public Sub ZemeALigySeNabizejiJenKVybraneZobrazeneSoutezi()
         VProgramu(Sub()
-                      Call New DataSetEvidenceTiketuTableAdapters.tabTiketTableAdapter().Insert(Now.Date, "Tiket č. 1", 0, 100, 0, 0, False, False, Nothing, Nothing, Nothing, "AKO", False, "")
+                      VlozitTiket()
                       Dim data As New DataSetEvidenceTiketu()
                       Dim fotbal = data.tabHra.AddtabHraRow("Fotbal", True, "")
                       Dim hokej = data.tabHra.AddtabHraRow("Hokej", True, "")
@@ -97,7 +97,7 @@ Public Class NovyZaznam
     <Fact>
     Public Sub TipyZEditoruSeUlozyANabizejiVNovemZaznamu()
         VProgramu(Sub()
-                      Call New DataSetEvidenceTiketuTableAdapters.tabTiketTableAdapter().Insert(Now.Date, "Tiket č. 1", 0, 100, 0, 0, False, False, Nothing, Nothing, Nothing, "AKO", False, "")
+                      VlozitTiket()
                       Dim okno = Hlavni()
                       Dim stavy As New List(Of String)
                       Dim nabidka As String = Nothing
@@ -119,7 +119,7 @@ Public Class NovyZaznam
                                                                        End Try
                                                                    End Sub)
                                               zaznam.Button_EditaceTip.PerformClick()
-                                              nabidka = String.Join(",", zaznam.ComboBox_Tip.Items.Cast(Of Object).Select(Function(polozka) zaznam.ComboBox_Tip.GetItemText(polozka)))
+                                              nabidka = String.Join(",", Texty(zaznam.ComboBox_Tip))
                                           End Sub)
 
                       Assert.Equal({"2 z 2", "1 z 2", "1 z 1"}, stavy)

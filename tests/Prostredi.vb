@@ -50,4 +50,14 @@ Public Module Prostredi
                   End Sub
         AddHandler formular.Shown, obsluha
     End Sub
+
+    ''' <summary>An open ticket "Tiket č. 1" with stake 100 and no bets.</summary>
+    Public Sub VlozitTiket()
+        Call New DataSetEvidenceTiketuTableAdapters.tabTiketTableAdapter().Insert(Now.Date, "Tiket č. 1", 0, 100, 0, 0, False, False, Nothing, Nothing, Nothing, "AKO", False, "")
+    End Sub
+
+    ''' <summary>The texts a list offers, in its order.</summary>
+    Public Function Texty(ByVal seznam As ComboBox) As String()
+        Return seznam.Items.Cast(Of Object)().Select(Function(polozka) seznam.GetItemText(polozka)).ToArray()
+    End Function
 End Module

@@ -5,7 +5,7 @@
 Public Class Vysledky
 
     Private Shared Function OknoSTiketemADvemaZaznamy() As FormHlavni
-        Call New DataSetEvidenceTiketuTableAdapters.tabTiketTableAdapter().Insert(Now.Date, "Tiket č. 1", 0, 100, 0, 0, False, False, Nothing, Nothing, Nothing, "AKO", False, "")
+        VlozitTiket()
         Dim zaznamy As New DataSetEvidenceTiketuTableAdapters.tabTiketZaznamTableAdapter()
         zaznamy.Insert(1, Now.Date, "A", "B", "", "1", 1.5, "", "", "", 1, False, False, "")
         zaznamy.Insert(1, Now.Date, "C", "D", "", "2", 2.0, "", "", "", 1, False, False, "")
