@@ -20,8 +20,8 @@ Public Class FormEditaceHra
     End Sub
     Private Sub FormEditaceHra_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ZapisovatHned(Me)
-        NavazatNaRelaci(Me.TabHraStátBindingSource, "tabHratabHraStát")
-        NavazatNaRelaci(Me.TabHraStátLigaBindingSource, "tabHraStáttabHraStátLiga")
+        NavazatNaRelaci(Me.TabHraStátBindingSource, "tabHratabHraStát", Me.DataGridView1)
+        NavazatNaRelaci(Me.TabHraStátLigaBindingSource, "tabHraStáttabHraStátLiga", Me.DataGridView2)
         ' The country and league grids show only rows related to the selected parent row.
         Me.TabHraTableAdapter.Fill(Me.DataSetEvidenceTiketu.tabHra)
         Me.TabHraStátTableAdapter.Fill(Me.DataSetEvidenceTiketu.tabHraStát)

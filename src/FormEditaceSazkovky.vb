@@ -17,7 +17,7 @@ Public Class FormEditaceSazkovky
 
     Private Sub FormEditaceSazkovky_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ZapisovatHned(Me)
-        NavazatNaRelaci(Me.TabSazkovaKancelarSbernaBindingSource, "tabSazkovaKancelartabSazkovaKancelarSberna")
+        NavazatNaRelaci(Me.TabSazkovaKancelarSbernaBindingSource, "tabSazkovaKancelartabSazkovaKancelarSberna", Me.DataGridView1)
         Me.TabSazkovaKancelarTableAdapter.Fill(Me.DataSetEvidenceTiketu.tabSazkovaKancelar)
         Me.TabSazkovaKancelarSbernaTableAdapter.Fill(Me.DataSetEvidenceTiketu.tabSazkovaKancelarSberna)
 

@@ -128,7 +128,7 @@ Public Class FormHlavni
     End Sub
 
     Private Sub FormHlavni_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        NavazatNaRelaci(TabTiketZaznamBindingSource, "tabTikettabTiketZaznam")
+        NavazatNaRelaci(TabTiketZaznamBindingSource, "tabTikettabTiketZaznam", TabTiketZaznamDataGridView)
         '----***KONTROLA AKTUALIZACE*****
         ad.VerzeJakaMaByt = "0.90"
         ad.SouborSVerzi = "C:\verzeEv.txt"

@@ -5,7 +5,7 @@
 ''' added through the detail gets its parent's key.
 ''' </summary>
 Module Relace
-    Public Sub NavazatNaRelaci(ByVal detail As BindingSource, ByVal nazevRelace As String)
+    Public Sub NavazatNaRelaci(ByVal detail As BindingSource, ByVal nazevRelace As String, Optional ByVal mrizka As DataGridView = Nothing)
         Dim master As BindingSource = detail.DataSource
         Dim relace As DataRelation = CType(master.List, DataView).Table.DataSet.Relations(nazevRelace)
         Dim obnovit As EventHandler = Sub(sender, e)
@@ -23,10 +23,17 @@ Module Relace
                                       End Sub
         detail.DataMember = ""
         obnovit(master, EventArgs.Empty)
+        ' Mono's DataGridView matches its columns to the properties of its list only when it is bound,
+        ' and it was bound while the detail still showed the master's properties.
+        If mrizka IsNot Nothing Then
+            mrizka.DataSource = Nothing
+            mrizka.DataSource = detail
+        End If
         AddHandler master.CurrentChanged, obnovit
-        ' Mono moves no position when the first row is added or the rows are loaded.
+        ' Mono moves no position when the first row is added or the rows are loaded. A new list of
+        ' the master is announced by its properties first, while its position is still the old one.
         AddHandler master.ListChanged, Sub(sender, e)
-                                           If e.ListChangedType <> ComponentModel.ListChangedType.ItemChanged Then obnovit(sender, e)
+                                           If e.ListChangedType < ComponentModel.ListChangedType.ItemChanged Then obnovit(sender, e)
                                        End Sub
     End Sub
 
@@ -45,9 +52,12 @@ Module Relace
 
     ''' <summary>
     ''' Adds a new row and makes it the current one, as .NET's AddNew does; Mono's AddNew leaves
-    ''' the position where it was, so the bound fields would edit another row.
+    ''' the position where it was, so the bound fields would edit another row. Mono announces the
+    ''' new row again when the bound fields write it into its table, so the grids of the source
+    ''' then read their rows anew.
     ''' </summary>
     Public Sub NovyRadek(ByVal zdroj As BindingSource)
         zdroj.Position = zdroj.IndexOf(zdroj.AddNew())
+        zdroj.ResetBindings(False)
     End Sub
 End Module

@@ -88,6 +88,9 @@ Public Class NovyTiket
                                                      sazkovky.TextBox2.Text = "Sběrna " & nazev
                                                      sazkovky.CheckBox1.Checked = True
                                                  Next
+                                                 Assert.Equal({"Sběrna K2|True"}, Bunky(sazkovky.DataGridView1))
+                                                 sazkovky.TabSazkovaKancelarBindingSource.Position = 0
+                                                 Assert.Equal({"Sběrna K1|True"}, Bunky(sazkovky.DataGridView1))
                                                  sazkovky.Close()
                                              End Sub)
                       PriZobrazeni(tiket, Sub()

@@ -19,31 +19,49 @@ Public Class NovyZaznam
     End Sub
 
     <Fact>
-    Public Sub SoutezStatALigaZEditoruSeNabizejiVNovemZaznamu()
+    Public Sub SoutezeStatyALigyZEditoruSeNabizejiVNovemZaznamu()
         VProgramu(Sub()
                       VlozitTiket()
                       Dim okno = Hlavni()
+                      Dim mrizky As New List(Of String)
                       Dim nabidka As New List(Of String)
                       VNovemZaznamu(okno, Sub(zaznam)
                                               VEditoruHry(zaznam, Sub(editor)
-                                                                      editor.ToolStripSoutez_Novy.PerformClick()
-                                                                      Vyplnit(editor.Sázková_kancelářTextBox, editor.CheckBox_Zobrazit, "Fotbal")
+                                                                      For Each soutez In {"Fotbal", "Hokej"}
+                                                                          editor.ToolStripSoutez_Novy.PerformClick()
+                                                                          Vyplnit(editor.Sázková_kancelářTextBox, editor.CheckBox_Zobrazit, soutez)
+                                                                          For Each stat In {" A", " B"}
+                                                                              editor.ToolStripStat_Novy.PerformClick()
+                                                                              Vyplnit(editor.TextBox2, editor.CheckBox1, soutez & stat)
+                                                                              For Each liga In {"1", "2"}
+                                                                                  editor.ToolStripLiga_Novy.PerformClick()
+                                                                                  Vyplnit(editor.TextBox4, editor.CheckBox2, soutez & stat & liga)
+                                                                              Next
+                                                                          Next
+                                                                      Next
+                                                                      mrizky.AddRange(Bunky(editor.DataGridView1).Concat(Bunky(editor.DataGridView2)))
+                                                                      ' A country deleted with its leagues, and another added after it.
+                                                                      editor.ToolStripStat_Delete.PerformClick()
                                                                       editor.ToolStripStat_Novy.PerformClick()
-                                                                      Vyplnit(editor.TextBox2, editor.CheckBox1, "Anglie")
+                                                                      Vyplnit(editor.TextBox2, editor.CheckBox1, "Hokej C")
                                                                       editor.ToolStripLiga_Novy.PerformClick()
-                                                                      Vyplnit(editor.TextBox4, editor.CheckBox2, "Premier League")
+                                                                      editor.TextBox4.Text = "Skrytá"
                                                                   End Sub)
-                                              nabidka.AddRange({zaznam.ComboBox_Hra, zaznam.ComboBox_Zeme, zaznam.ComboBox_Liga}.Select(Function(seznam) String.Join(",", Texty(seznam))))
+                                              For Each hra In {0, 1}
+                                                  zaznam.ComboBox_Hra.SelectedIndex = hra
+                                                  nabidka.AddRange({zaznam.ComboBox_Hra, zaznam.ComboBox_Zeme, zaznam.ComboBox_Liga}.Select(Function(seznam) String.Join(",", Texty(seznam))))
+                                              Next
                                           End Sub)
 
-                      Assert.Equal({"Fotbal", "Anglie", "Premier League"}, nabidka)
+                      Assert.Equal({"Hokej A|True", "Hokej B|True", "Hokej B1|True", "Hokej B2|True"}, mrizky)
+                      Assert.Equal({"Fotbal,Hokej", "Fotbal A,Fotbal B", "Fotbal A1,Fotbal A2", "Fotbal,Hokej", "Hokej A,Hokej C", "Hokej A1,Hokej A2"}, nabidka)
                       Dim data As New DataSetEvidenceTiketu()
                       Call New DataSetEvidenceTiketuTableAdapters.tabHraTableAdapter().Fill(data.tabHra)
                       Call New DataSetEvidenceTiketuTableAdapters.tabHraStátTableAdapter().Fill(data.tabHraStát)
                       Call New DataSetEvidenceTiketuTableAdapters.tabHraStátLigaTableAdapter().Fill(data.tabHraStátLiga)
-                      Assert.Equal({1, 1, 1}, {data.tabHra.Count, data.tabHraStát.Count, data.tabHraStátLiga.Count})
-                      Assert.Equal(data.tabHra(0).ID, data.tabHraStát(0).ID_hra)
-                      Assert.Equal(data.tabHraStát(0).ID, data.tabHraStátLiga(0).ID_stát)
+                      ' The relations of the data set don't cascade: the deleted country's leagues stay, without it.
+                      Assert.Equal({"Fotbal/Fotbal A/Fotbal A1", "Fotbal/Fotbal A/Fotbal A2", "Fotbal/Fotbal B/Fotbal B1", "Fotbal/Fotbal B/Fotbal B2", "Hokej/Hokej A/Hokej A1", "Hokej/Hokej A/Hokej A2", "Hokej B1", "Hokej B2", "Hokej/Hokej C/Skrytá"},
+                                   data.tabHraStátLiga.Cast(Of DataSetEvidenceTiketu.tabHraStátLigaRow)().Select(Function(liga) If(liga.tabHraStátRow Is Nothing, "", liga.tabHraStátRow.tabHraRow.Soutěž & "/" & liga.tabHraStátRow.Stát & "/") & liga.Liga).ToArray())
                       ' Closing the new bet form with its cancel button adds no bet.
                       Assert.Equal("1/0", okno.ToolStripStatus_PocetZaznamu.Text)
                   End Sub)

@@ -60,4 +60,9 @@ Public Module Prostredi
     Public Function Texty(ByVal seznam As ComboBox) As String()
         Return seznam.Items.Cast(Of Object)().Select(Function(polozka) seznam.GetItemText(polozka)).ToArray()
     End Function
+
+    ''' <summary>The texts of a grid's shown cells, a row a string, its cells parted by "|".</summary>
+    Public Function Bunky(ByVal mrizka As DataGridView) As String()
+        Return mrizka.Rows.Cast(Of DataGridViewRow)().Select(Function(radek) String.Join("|", radek.Cells.Cast(Of DataGridViewCell)().Where(Function(bunka) bunka.OwningColumn.Visible).Select(Function(bunka) CStr(bunka.FormattedValue)))).ToArray()
+    End Function
 End Module

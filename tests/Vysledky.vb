@@ -23,6 +23,7 @@ Public Class Vysledky
                       Assert.Equal(200.0, tiket.Možná_výhra, 6)
                       Assert.Equal(0.0, tiket.Zisk)
                       Assert.False(tiket.Dohráno)
+                      Assert.EndsWith("|True|False|", Bunky(okno.TabTiketZaznamDataGridView)(0))
 
                       okno.ToolStripZaznam_MoveLast.PerformClick()
                       okno.ContexMenuZaznam_Vyhra.PerformClick()
@@ -48,10 +49,12 @@ Public Class Vysledky
                       Assert.True(tiket.Dohráno)
                       Assert.Equal(FormatNumber(-100, 2), okno.ToolStripTiket_Soucet.Text)
                       Assert.Equal(Color.Red, okno.ToolStripTiket_Soucet.BackColor)
+                      Assert.EndsWith("|False|True|", Bunky(okno.TabTiketZaznamDataGridView)(0))
 
                       okno.ContexMenuZaznam_ZatimSeHraje.PerformClick()
                       Assert.Equal(0.0, tiket.Zisk)
                       Assert.False(tiket.Dohráno)
+                      Assert.EndsWith("|False|False|", Bunky(okno.TabTiketZaznamDataGridView)(0))
                   End Sub)
     End Sub
 End Class
