@@ -2,6 +2,7 @@ Public Class FormNovyTiket
 
     Private Sub FormNovyTiket_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         NavazatNaRelaci(Me.TabSazkovaKancelartabSazkovaKancelarSbernaBindingSource, "tabSazkovaKancelartabSazkovaKancelarSberna")
+        UkazovatAktualniRadek(Me.ComboBox_Serie, Me.ComboBox_SazkovaKancelar, Me.ComboBox_Sberna, Me.ComboBox_TypSazky)
         ' The branch list is bound through the office relation, so it shows only branches of the
         ' selected office.
         Me.TabSazkovaKancelarTableAdapter.FillSortaceDoNovyTiket(Me.DataSetEvidenceTiketu.tabSazkovaKancelar)

@@ -5,6 +5,11 @@ Public Class FormNovyZaznam
         ' country relation, so each shows only the rows of the item selected above it.
         NavazatNaRelaci(Me.TabHratabHraStátBindingSource, "tabHratabHraStát")
         NavazatNaRelaci(Me.TabHraStáttabHraStátLigaBindingSource, "tabHraStáttabHraStátLiga")
+        UkazovatAktualniRadek(Me.ComboBox_Tip, Me.ComboBox_Hra, Me.ComboBox_Zeme, Me.ComboBox_Liga)
+        ' Mono's NumericUpDown takes the first key typed into the round's box, still showing the
+        ' text it started with, for a change of its own, and keeps 0; a value set once ends that.
+        Me.NumericUpDown_Kolo.Value = 1
+        Me.NumericUpDown_Kolo.Value = 0
         Me.TabTipTableAdapter.FillSortaceDoNovyZaznam(Me.DataSetEvidenceTiketu.tabTip)
         Me.TabHraTableAdapter.FillSortaceDoNovyZaznam(Me.DataSetEvidenceTiketu.tabHra)
         Me.TabHraStátTableAdapter.FillSortaceDoNovyZaznam(Me.DataSetEvidenceTiketu.tabHraStát)

@@ -51,6 +51,17 @@ Module Relace
     End Sub
 
     ''' <summary>
+    ''' Mono's ComboBox loses its selection whenever its list of two or more rows changes, so the
+    ''' lists show the current row of their source again, as .NET's do.
+    ''' </summary>
+    Public Sub UkazovatAktualniRadek(ByVal ParamArray seznamy() As ComboBox)
+        For Each seznam As ComboBox In seznamy
+            Dim spravce As CurrencyManager = seznam.BindingContext(seznam.DataSource)
+            AddHandler spravce.ItemChanged, Sub(sender, e) seznam.SelectedIndex = spravce.Position
+        Next
+    End Sub
+
+    ''' <summary>
     ''' Adds a new row and makes it the current one, as .NET's AddNew does; Mono's AddNew leaves
     ''' the position where it was, so the bound fields would edit another row. Mono announces the
     ''' new row again when the bound fields write it into its table, so the grids of the source

@@ -6,17 +6,22 @@ Public Class NovyTiket
                       Dim serie As New DataSetEvidenceTiketu.tabSerieDataTable()
                       serie.AddtabSerieRow("Skrytá", False, "")
                       serie.AddtabSerieRow("Série A", True, "")
+                      serie.AddtabSerieRow("Série B", True, "")
                       Call New DataSetEvidenceTiketuTableAdapters.tabSerieTableAdapter().Update(serie)
                       Dim kancelare As New DataSetEvidenceTiketu()
                       Dim tipsport = kancelare.tabSazkovaKancelar.AddtabSazkovaKancelarRow("Kancelář 1", "", True, "")
                       kancelare.tabSazkovaKancelarSberna.AddtabSazkovaKancelarSbernaRow(tipsport, "Sběrna 1", True, "")
+                      kancelare.tabSazkovaKancelarSberna.AddtabSazkovaKancelarSbernaRow(tipsport, "Sběrna 2", True, "")
+                      kancelare.tabSazkovaKancelar.AddtabSazkovaKancelarRow("Kancelář 2", "", True, "")
                       Call New DataSetEvidenceTiketuTableAdapters.tabSazkovaKancelarTableAdapter().Update(kancelare.tabSazkovaKancelar)
                       Call New DataSetEvidenceTiketuTableAdapters.tabSazkovaKancelarSbernaTableAdapter().Update(kancelare.tabSazkovaKancelarSberna)
 
                       Dim okno = Hlavni()
                       Dim dialog = Global.Evidence_tiketu.My.MyProject.Forms.FormNovyTiket
                       PriZobrazeni(dialog, Sub()
-                                               Assert.Equal(1, dialog.ComboBox_Serie.Items.Count)
+                                               ' The lists open on their first shown rows, and those are saved.
+                                               Assert.Equal({"Série A", "Kancelář 1", "Sběrna 1", "AKO"}, {dialog.ComboBox_Serie.Text, dialog.ComboBox_SazkovaKancelar.Text, dialog.ComboBox_Sberna.Text, dialog.ComboBox_TypSazky.Text})
+                                               Assert.Equal(2, dialog.ComboBox_Serie.Items.Count)
                                                dialog.NumericUpDown_Vklad.Value = 250
                                                dialog.CheckBox_MP.Checked = True
                                                dialog.ComboBox_TypSazky.SelectedIndex = 1

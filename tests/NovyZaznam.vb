@@ -19,6 +19,51 @@ Public Class NovyZaznam
     End Sub
 
     <Fact>
+    Public Sub JednocifernyKoloSeUlozi()
+        VProgramu(Sub()
+                      VlozitTiket()
+                      Dim okno = Hlavni()
+                      Dim zaznam = Global.Evidence_tiketu.My.MyProject.Forms.FormNovyZaznam
+                      PriZobrazeni(zaznam, Sub()
+                                               ' As typed: the box's text changes, its value is read at OK.
+                                               zaznam.NumericUpDown_Kolo.Text = "7"
+                                               zaznam.Button1.PerformClick()
+                                           End Sub)
+                      okno.ToolStrip_NovyZaznam.PerformClick()
+                      Assert.Equal(7S, New DataSetEvidenceTiketuTableAdapters.tabTiketZaznamTableAdapter().GetSortaceDleIDTiketu(1)(0).Kolo)
+                      Assert.Equal("7", Bunky(okno.TabTiketZaznamDataGridView)(0).Split("|"c)(8))
+                  End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SeznamySeOtevirajiNaRadcichKtereSeUlozi()
+        VProgramu(Sub()
+                      VlozitTiket()
+                      Dim data As New DataSetEvidenceTiketu()
+                      data.tabTip.AddtabTipRow("1", True, "")
+                      data.tabTip.AddtabTipRow("X", True, "")
+                      Dim fotbal = data.tabHra.AddtabHraRow("Fotbal", True, "")
+                      data.tabHraStátLiga.AddtabHraStátLigaRow(data.tabHraStát.AddtabHraStátRow(fotbal, "Cesko", True, ""), "1. liga", True, "")
+                      data.tabHraStátLiga.AddtabHraStátLigaRow(data.tabHraStát.AddtabHraStátRow(fotbal, "Anglie", True, ""), "Premier League", True, "")
+                      Call New DataSetEvidenceTiketuTableAdapters.tabTipTableAdapter().Update(data.tabTip)
+                      Call New DataSetEvidenceTiketuTableAdapters.tabHraTableAdapter().Update(data.tabHra)
+                      Call New DataSetEvidenceTiketuTableAdapters.tabHraStátTableAdapter().Update(data.tabHraStát)
+                      Call New DataSetEvidenceTiketuTableAdapters.tabHraStátLigaTableAdapter().Update(data.tabHraStátLiga)
+                      Dim okno = Hlavni()
+                      Dim zaznam = Global.Evidence_tiketu.My.MyProject.Forms.FormNovyZaznam
+                      Dim ukazane As String() = Nothing
+                      PriZobrazeni(zaznam, Sub()
+                                               ukazane = {zaznam.ComboBox_Tip.Text, zaznam.ComboBox_Hra.Text, zaznam.ComboBox_Zeme.Text, zaznam.ComboBox_Liga.Text}
+                                               zaznam.Button1.PerformClick()
+                                           End Sub)
+                      okno.ToolStrip_NovyZaznam.PerformClick()
+                      Assert.Equal({"1", "Fotbal", "Anglie", "Premier League"}, ukazane)
+                      Dim ulozeny = New DataSetEvidenceTiketuTableAdapters.tabTiketZaznamTableAdapter().GetSortaceDleIDTiketu(1)(0)
+                      Assert.Equal(ukazane, {ulozeny.Tip, ulozeny.Hra, ulozeny.Země, ulozeny.Liga})
+                  End Sub)
+    End Sub
+
+    <Fact>
     Public Sub SoutezeStatyALigyZEditoruSeNabizejiVNovemZaznamu()
         VProgramu(Sub()
                       VlozitTiket()
