@@ -63,12 +63,14 @@ Module Relace
 
     ''' <summary>
     ''' Adds a new row and makes it the current one, as .NET's AddNew does; Mono's AddNew leaves
-    ''' the position where it was, so the bound fields would edit another row. Mono announces the
-    ''' new row again when the bound fields write it into its table, so the grids of the source
-    ''' then read their rows anew.
+    ''' the position where it was, so the bound fields would edit another row. The row goes into
+    ''' its table at once: Mono reports no change of a row of a relation's view until then, so its
+    ''' grid would not show what is typed. Mono announces the row again when it goes into the
+    ''' table, so the grids of the source then read their rows anew.
     ''' </summary>
     Public Sub NovyRadek(ByVal zdroj As BindingSource)
         zdroj.Position = zdroj.IndexOf(zdroj.AddNew())
+        zdroj.EndEdit()
         zdroj.ResetBindings(False)
     End Sub
 End Module
