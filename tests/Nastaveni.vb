@@ -26,4 +26,24 @@ Public Class Nastaveni
                       Assert.False(Global.Evidence_tiketu.My.MySettings.Default.Tiket_SloupecPoznamka)
                   End Sub)
     End Sub
+
+    <Fact>
+    Public Sub ZavreniUloziStavOknaAVychoziPopisProDalsiStart()
+        VProgramu(Sub()
+                      ' The first start: no stored settings yet.
+                      Dim nastaveni = Global.Evidence_tiketu.My.MySettings.Default
+                      For Each soubor In Directory.GetFiles(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "user.config", SearchOption.AllDirectories).Where(Function(cesta) cesta.Contains("Evidencetiketu.Tests"))
+                          File.Delete(soubor)
+                      Next
+                      nastaveni.Reload()
+                      Hlavni().Close()
+                      ' Saved as at the program's exit, read as at its next start.
+                      nastaveni.Save()
+                      nastaveni.Reload()
+                      Assert.Equal(FormWindowState.Normal, nastaveni.FormHlavniWindowsState)
+                      Assert.Equal("Normal", nastaveni.PropertyValues("FormHlavniWindowsState").SerializedValue)
+                      Assert.Equal("Tiket č.", nastaveni.NastaveniPopis)
+                      Assert.True(nastaveni.Tiket_SloupecPoznamka)
+                  End Sub)
+    End Sub
 End Class
