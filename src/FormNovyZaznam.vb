@@ -7,7 +7,8 @@ Public Class FormNovyZaznam
         NavazatNaRelaci(Me.TabHraStáttabHraStátLigaBindingSource, "tabHraStáttabHraStátLiga")
         UkazovatAktualniRadek(Me.ComboBox_Tip, Me.ComboBox_Hra, Me.ComboBox_Zeme, Me.ComboBox_Liga)
         ' Mono's NumericUpDown takes the first key typed into the round's box, still showing the
-        ' text it started with, for a change of its own, and keeps 0; a value set once ends that.
+        ' text it started with, for a change of its own, and keeps 0; setting its value away and
+        ' back ends that.
         Me.NumericUpDown_Kolo.Value = 1
         Me.NumericUpDown_Kolo.Value = 0
         Me.TabTipTableAdapter.FillSortaceDoNovyZaznam(Me.DataSetEvidenceTiketu.tabTip)
