@@ -46,9 +46,7 @@ Public Class NovyZaznam
                       data.tabHraStátLiga.AddtabHraStátLigaRow(data.tabHraStát.AddtabHraStátRow(fotbal, "Cesko", True, ""), "1. liga", True, "")
                       data.tabHraStátLiga.AddtabHraStátLigaRow(data.tabHraStát.AddtabHraStátRow(fotbal, "Anglie", True, ""), "Premier League", True, "")
                       Call New DataSetEvidenceTiketuTableAdapters.tabTipTableAdapter().Update(data.tabTip)
-                      Call New DataSetEvidenceTiketuTableAdapters.tabHraTableAdapter().Update(data.tabHra)
-                      Call New DataSetEvidenceTiketuTableAdapters.tabHraStátTableAdapter().Update(data.tabHraStát)
-                      Call New DataSetEvidenceTiketuTableAdapters.tabHraStátLigaTableAdapter().Update(data.tabHraStátLiga)
+                      UlozitHry(data)
                       Dim okno = Hlavni()
                       Dim zaznam = Global.Evidence_tiketu.My.MyProject.Forms.FormNovyZaznam
                       Dim ukazane As String() = Nothing
@@ -141,9 +139,7 @@ Public Class NovyZaznam
                       data.tabHra.AddtabHraRow("Skrytá", False, "")
                       data.tabHraStátLiga.AddtabHraStátLigaRow(data.tabHraStát.AddtabHraStátRow(fotbal, "Anglie", True, ""), "Premier League", True, "")
                       data.tabHraStátLiga.AddtabHraStátLigaRow(data.tabHraStát.AddtabHraStátRow(hokej, "Česko", True, ""), "Extraliga", True, "")
-                      Call New DataSetEvidenceTiketuTableAdapters.tabHraTableAdapter().Update(data.tabHra)
-                      Call New DataSetEvidenceTiketuTableAdapters.tabHraStátTableAdapter().Update(data.tabHraStát)
-                      Call New DataSetEvidenceTiketuTableAdapters.tabHraStátLigaTableAdapter().Update(data.tabHraStátLiga)
+                      UlozitHry(data)
 
                       Dim okno = Hlavni()
                       Dim nabidka As New List(Of String)
@@ -236,6 +232,13 @@ Public Class NovyZaznam
     Private Sub Vyplnit(ByVal nazev As TextBox, ByVal zobrazit As CheckBox, ByVal hodnota As String)
         nazev.Text = hodnota
         zobrazit.Checked = True
+    End Sub
+
+    ''' <summary>Saves the competitions, countries and leagues of the data set, parents first.</summary>
+    Private Sub UlozitHry(ByVal data As DataSetEvidenceTiketu)
+        Call New DataSetEvidenceTiketuTableAdapters.tabHraTableAdapter().Update(data.tabHra)
+        Call New DataSetEvidenceTiketuTableAdapters.tabHraStátTableAdapter().Update(data.tabHraStát)
+        Call New DataSetEvidenceTiketuTableAdapters.tabHraStátLigaTableAdapter().Update(data.tabHraStátLiga)
     End Sub
 
     Private Function UlozenyTiket() As DataSetEvidenceTiketu.tabTiketRow
