@@ -15,8 +15,10 @@ Module Relace
                                           master.EndEdit()
                                           ' Mono's DataGridView keeps the old position for the new rows.
                                           detail.Position = 0
+                                          ' Mono's BindingSource puts its own empty Filter on a list it is given,
+                                          ' so the view has no rows by their state, not by a filter.
                                           If master.Count = 0 Then
-                                              detail.DataSource = New DataView(relace.ChildTable, "1 = 0", "", DataViewRowState.CurrentRows)
+                                              detail.DataSource = New DataView(relace.ChildTable, "", "", DataViewRowState.None)
                                           Else
                                               detail.DataSource = CType(master.Current, DataRowView).CreateChildView(relace)
                                           End If

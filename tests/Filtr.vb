@@ -28,6 +28,27 @@ Public Class Filtr
     End Sub
 
     <Fact>
+    Public Sub FiltrBezTiketuNeukazujeZadneZaznamy()
+        VProgramu(Sub()
+                      VlozitTiket()
+                      Call New DataSetEvidenceTiketuTableAdapters.tabTiketZaznamTableAdapter().Insert(1, Now.Date, "Sparta", "Slavia", "", "1", 1.5, "", "", "", 1, False, False, "")
+                      Dim okno = Hlavni()
+                      Dim dialog = Global.Evidence_tiketu.My.MyProject.Forms.FormFiltr
+                      PriOtevreni(dialog, Sub()
+                                              dialog.TextBox_Popis.Text = "xyz"
+                                              dialog.Button_Filtr.PerformClick()
+                                          End Sub)
+                      okno.ToolStripButton1.PerformClick()
+                      Assert.Empty(Bunky(okno.TabTiketZaznamDataGridView))
+
+                      PriOtevreni(dialog, Sub() dialog.Button_ZrusitFiltr.PerformClick())
+                      okno.ToolStripButton1.PerformClick()
+                      Assert.Equal({"Tiket č. 1"}, Popisy(okno))
+                      Assert.StartsWith(Now.ToShortDateString() & "|Sparta|Slavia|", Bunky(okno.TabTiketZaznamDataGridView).Single())
+                  End Sub)
+    End Sub
+
+    <Fact>
     Public Sub StartZrusiFiltrZanechanyVProgramu()
         VProgramu(Sub()
                       Dim tikety As New DataSetEvidenceTiketuTableAdapters.tabTiketTableAdapter()

@@ -130,6 +130,26 @@ Public Class NovyZaznam
     End Sub
 
     <Fact>
+    Public Sub PoSmazaniVsechSouteziNeukazujeEditorZadneStatyALigy()
+        VProgramu(Sub()
+                      VlozitTiket()
+                      Dim data As New DataSetEvidenceTiketu()
+                      For Each soutez In {"Fotbal", "Hokej"}
+                          data.tabHraStátLiga.AddtabHraStátLigaRow(data.tabHraStát.AddtabHraStátRow(data.tabHra.AddtabHraRow(soutez, True, ""), soutez & " A", True, ""), soutez & " A1", True, "")
+                      Next
+                      UlozitHry(data)
+                      Dim okno = Hlavni()
+                      Dim mrizky As String() = Nothing
+                      VNovemZaznamu(okno, Sub(zaznam) VEditoruHry(zaznam, Sub(editor)
+                                                                              editor.ToolStripSoutez_Delete.PerformClick()
+                                                                              editor.ToolStripSoutez_Delete.PerformClick()
+                                                                              mrizky = Bunky(editor.DataGridView1).Concat(Bunky(editor.DataGridView2)).ToArray()
+                                                                          End Sub))
+                      Assert.Empty(mrizky)
+                  End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ZemeALigySeNabizejiJenKVybraneZobrazeneSoutezi()
         VProgramu(Sub()
                       VlozitTiket()
