@@ -75,4 +75,16 @@ Module Relace
         zdroj.EndEdit()
         zdroj.ResetBindings(False)
     End Sub
+
+    ''' <summary>
+    ''' Mono's ToolStrip sizes a ToolStripTextBox and its box to the text it holds whenever it lays
+    ''' them out, so a record counter that held no text then was 1 px wide. The designer's size, which
+    ''' the item gives back once it no longer sizes itself, becomes the least size of the box.
+    ''' </summary>
+    Public Sub DrzetVelikost(ByVal ParamArray pocitadla() As ToolStripTextBox)
+        For Each pocitadlo As ToolStripTextBox In pocitadla
+            pocitadlo.AutoSize = False
+            pocitadlo.TextBox.MinimumSize = pocitadlo.Size
+        Next
+    End Sub
 End Module

@@ -17,6 +17,9 @@ Public Class Start
                       Assert.Equal("1", okno.ToolStripTiket_AktualniTiket.Text)
                       Assert.Equal("z 2", okno.ToolStripTiket_SoucetTiketu.Text)
                       Assert.Equal("z 2", okno.ToolStripZaznam_SoucetZaznamu.Text)
+                      Dim pocitadlo = okno.ToolStripZaznam_AktualniZaznam
+                      Assert.Equal("1", pocitadlo.Text)
+                      Assert.InRange(pocitadlo.TextBox.Width, TextRenderer.MeasureText(pocitadlo.Text, pocitadlo.Font).Width, Integer.MaxValue)
                       Assert.Equal("2/3", okno.ToolStripStatus_PocetZaznamu.Text)
                       Assert.Equal(FormatNumber(100, 2), okno.ToolStripTiket_Soucet.Text)
                       Assert.Equal(FormatNumber(50, 2) & "%", okno.ToolStripSoucetVProcentech.Text)
