@@ -15,7 +15,7 @@ Public Class FormEditSerie
 
     Private Sub FormEditSerie_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ZapisovatHned(Me)
-        DrzetVelikost(Me.ToolStripZaznam_Aktualni)
+        UpravitPocitadla(Me.ToolStripZaznam_Aktualni)
         Me.TabSerieTableAdapter.Fill(Me.DataSetEvidenceTiketu.tabSerie)
         '############################################# Naplnìní TOOLSTRIP
         Me.nacteniPoctuzaznamu()

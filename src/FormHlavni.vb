@@ -129,7 +129,7 @@ Public Class FormHlavni
 
     Private Sub FormHlavni_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         NavazatNaRelaci(TabTiketZaznamBindingSource, "tabTikettabTiketZaznam", TabTiketZaznamDataGridView)
-        DrzetVelikost(ToolStripTiket_AktualniTiket, ToolStripZaznam_AktualniZaznam)
+        UpravitPocitadla(ToolStripTiket_AktualniTiket, ToolStripZaznam_AktualniZaznam)
         '----***KONTROLA AKTUALIZACE*****
         ad.VerzeJakaMaByt = "0.90"
         ad.SouborSVerzi = "C:\verzeEv.txt"

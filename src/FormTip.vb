@@ -20,7 +20,7 @@ Public Class FormTip
     End Sub
     Private Sub FormTip_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ZapisovatHned(Me)
-        DrzetVelikost(Me.ToolStripZaznam_Aktualni)
+        UpravitPocitadla(Me.ToolStripZaznam_Aktualni)
         Me.TabTipTableAdapter.Fill(Me.DataSetEvidenceTiketu.tabTip)
         nacteniPoctuzaznamu()
 

@@ -80,11 +80,14 @@ Module Relace
     ''' Mono's ToolStrip sizes a ToolStripTextBox and its box to the text it holds whenever it lays
     ''' them out, so a record counter that held no text then was 1 px wide. The designer's size, which
     ''' the item gives back once it no longer sizes itself, becomes the least size of the box.
+    ''' Mono's finalizer of a ToolStripTextBox disposes its box too, which lays out the strip after
+    ''' what that needs is gone; End leaves the counters to it, so they are not finalized.
     ''' </summary>
-    Public Sub DrzetVelikost(ByVal ParamArray pocitadla() As ToolStripTextBox)
+    Public Sub UpravitPocitadla(ByVal ParamArray pocitadla() As ToolStripTextBox)
         For Each pocitadlo As ToolStripTextBox In pocitadla
             pocitadlo.AutoSize = False
             pocitadlo.TextBox.MinimumSize = pocitadlo.Size
+            GC.SuppressFinalize(pocitadlo)
         Next
     End Sub
 End Module
