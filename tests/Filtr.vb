@@ -8,20 +8,13 @@ Public Class Filtr
                           tikety.Insert(Now.Date, popis, 2.0, 100, 0, 100, False, False, Nothing, Nothing, Nothing, "SOLO", False, "")
                       Next
                       Dim okno = Hlavni()
-                      Dim dialog = Global.Evidence_tiketu.My.MyProject.Forms.FormFiltr
-
-                      PriOtevreni(dialog, Sub()
-                                              dialog.TextBox_Popis.Text = "Tiket%"
-                                              dialog.Button_Filtr.PerformClick()
-                                          End Sub)
-                      okno.ToolStripButton1.PerformClick()
+                      Filtrovat(okno, "Tiket%")
                       Assert.Equal({"Tiket č. 1", "Tiket č. 2"}, Popisy(okno))
                       Assert.True(okno.ToolStripStatus_FiltrPopis.Visible)
                       Assert.Equal("Tiket%", okno.ToolStripStatus_FiltrPopis.Text)
 
                       ' The program keeps the closed dialog, so this is its second showing.
-                      PriOtevreni(dialog, Sub() dialog.Button_ZrusitFiltr.PerformClick())
-                      okno.ToolStripButton1.PerformClick()
+                      Filtrovat(okno, Nothing)
                       Assert.Equal({"Tiket č. 1", "Jiný", "Tiket č. 2"}, Popisy(okno))
                       Assert.False(okno.ToolStripStatus_FiltrPopis.Visible)
                   End Sub)
@@ -33,16 +26,10 @@ Public Class Filtr
                       VlozitTiket()
                       Call New DataSetEvidenceTiketuTableAdapters.tabTiketZaznamTableAdapter().Insert(1, Now.Date, "Sparta", "Slavia", "", "1", 1.5, "", "", "", 1, False, False, "")
                       Dim okno = Hlavni()
-                      Dim dialog = Global.Evidence_tiketu.My.MyProject.Forms.FormFiltr
-                      PriOtevreni(dialog, Sub()
-                                              dialog.TextBox_Popis.Text = "xyz"
-                                              dialog.Button_Filtr.PerformClick()
-                                          End Sub)
-                      okno.ToolStripButton1.PerformClick()
+                      Filtrovat(okno, "xyz")
                       Assert.Empty(Bunky(okno.TabTiketZaznamDataGridView))
 
-                      PriOtevreni(dialog, Sub() dialog.Button_ZrusitFiltr.PerformClick())
-                      okno.ToolStripButton1.PerformClick()
+                      Filtrovat(okno, Nothing)
                       Assert.Equal({"Tiket č. 1"}, Popisy(okno))
                       Assert.StartsWith(Now.ToShortDateString() & "|Sparta|Slavia|", Bunky(okno.TabTiketZaznamDataGridView).Single())
                   End Sub)
@@ -67,6 +54,20 @@ Public Class Filtr
     Private Function Popisy(ByVal okno As FormHlavni) As String()
         Return okno.TabTiketBindingSource.Cast(Of DataRowView).Select(Function(radek) CStr(radek("Popis"))).ToArray()
     End Function
+
+    ''' <summary>Filters the main window's tickets by a pattern through the Filtr dialog, or cancels the filter without one.</summary>
+    Private Sub Filtrovat(ByVal okno As FormHlavni, ByVal vzor As String)
+        Dim dialog = Global.Evidence_tiketu.My.MyProject.Forms.FormFiltr
+        PriOtevreni(dialog, Sub()
+                                If vzor Is Nothing Then
+                                    dialog.Button_ZrusitFiltr.PerformClick()
+                                Else
+                                    dialog.TextBox_Popis.Text = vzor
+                                    dialog.Button_Filtr.PerformClick()
+                                End If
+                            End Sub)
+        okno.ToolStripButton1.PerformClick()
+    End Sub
 
     ''' <summary>
     ''' Like PriZobrazeni, also for a dialog shown again: its Shown event comes only at the first
