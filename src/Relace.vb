@@ -42,10 +42,14 @@ Module Relace
     ''' <summary>
     ''' Mono's CurrencyManager takes no value from the bound fields when an edit ends or the
     ''' position moves, as .NET's does, so the fields of the form write each change at once.
+    ''' Mono's Binding leaves the last value in a field whose source has no rows; the field
+    ''' shows nothing then, as on .NET.
     ''' </summary>
     Public Sub ZapisovatHned(ByVal prvek As Control)
         For Each vazba As Binding In prvek.DataBindings
             vazba.DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged
+            Dim zdroj As BindingSource = TryCast(vazba.DataSource, BindingSource)
+            If zdroj IsNot Nothing Then AddHandler zdroj.ListChanged, Sub(sender, e) If zdroj.Count = 0 Then ComponentModel.TypeDescriptor.GetProperties(vazba.Control)(vazba.PropertyName).SetValue(vazba.Control, Nothing)
         Next
         For Each vnoreny As Control In prvek.Controls
             ZapisovatHned(vnoreny)

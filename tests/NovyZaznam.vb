@@ -150,6 +150,26 @@ Public Class NovyZaznam
     End Sub
 
     <Fact>
+    Public Sub SoutezBezStatuNeukazujeStatAniLiguJine()
+        VProgramu(Sub()
+                      VlozitTiket()
+                      Dim data As New DataSetEvidenceTiketu()
+                      data.tabHraStátLiga.AddtabHraStátLigaRow(data.tabHraStát.AddtabHraStátRow(data.tabHra.AddtabHraRow("Fotbal", True, ""), "Cesko", True, ""), "1. liga", True, "")
+                      data.tabHra.AddtabHraRow("Tenis", True, "")
+                      UlozitHry(data)
+                      Dim okno = Hlavni()
+                      Dim pole As New List(Of String)
+                      VNovemZaznamu(okno, Sub(zaznam) VEditoruHry(zaznam, Sub(editor)
+                                                                              For Each radek In {1, 0}
+                                                                                  editor.TabSerieDataGridView.CurrentCell = editor.TabSerieDataGridView(1, radek)
+                                                                                  pole.Add(String.Join("|", editor.Sázková_kancelářTextBox.Text, editor.TextBox2.Text, editor.CheckBox1.Checked, editor.TextBox4.Text, editor.CheckBox2.Checked))
+                                                                              Next
+                                                                          End Sub))
+                      Assert.Equal({"Tenis||False||False", "Fotbal|Cesko|True|1. liga|True"}, pole)
+                  End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ZemeALigySeNabizejiJenKVybraneZobrazeneSoutezi()
         VProgramu(Sub()
                       VlozitTiket()
