@@ -59,10 +59,16 @@ Namespace DataSetEvidenceTiketuTableAdapters
 
         '''<summary>
         '''Fills the table with the rows of this adapter's table that the condition (WHERE and
-        '''ORDER BY) selects.
+        '''ORDER BY) selects. A new row then gets an ID above every ID that the rows under this
+        '''table point to, so it never takes over the rows left under a deleted row, as none
+        '''does with Jet's AutoNumber.
         '''</summary>
         Protected Function Naplnit(ByVal dataTable As Global.System.Data.DataTable, ByVal podminka As String, ByVal ParamArray hodnoty() As Object) As Integer
             If m_clearBeforeFill Then dataTable.Clear()
+            For Each relace As Global.System.Data.DataRelation In dataTable.ChildRelations
+                Dim nejvyssi As Object = Skalar("SELECT MAX([" & relace.ChildColumns(0).ColumnName & "]) FROM [" & relace.ChildTable.TableName & "]")
+                If nejvyssi IsNot Global.System.DBNull.Value Then relace.ParentColumns(0).AutoIncrementSeed = nejvyssi + 1
+            Next
             Using pripojeni = Spojeni(), adapter As New Global.Mono.Data.Sqlite.SqliteDataAdapter(Prikaz(pripojeni, "SELECT * FROM [" & m_tabulka & "] " & podminka, hodnoty))
                 Return adapter.Fill(dataTable)
             End Using

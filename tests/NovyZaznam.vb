@@ -170,6 +170,31 @@ Public Class NovyZaznam
     End Sub
 
     <Fact>
+    Public Sub NovaSoutezNemaStatySmazane()
+        VProgramu(Sub()
+                      VlozitTiket()
+                      Dim data As New DataSetEvidenceTiketu()
+                      data.tabHra.AddtabHraRow("Fotbal", True, "")
+                      data.tabHraStát.AddtabHraStátRow(data.tabHra.AddtabHraRow("Tenis", True, ""), "Rakousko", True, "")
+                      UlozitHry(data)
+                      Dim okno = Hlavni()
+                      Dim staty As String() = Nothing
+                      VNovemZaznamu(okno, Sub(zaznam)
+                                              VEditoruHry(zaznam, Sub(editor)
+                                                                      editor.TabSerieDataGridView.CurrentCell = editor.TabSerieDataGridView(1, 1)
+                                                                      editor.ToolStripSoutez_Delete.PerformClick()
+                                                                  End Sub)
+                                              VEditoruHry(zaznam, Sub(editor)
+                                                                      editor.ToolStripSoutez_Novy.PerformClick()
+                                                                      Vyplnit(editor.Sázková_kancelářTextBox, editor.CheckBox_Zobrazit, "Golf")
+                                                                      staty = Bunky(editor.DataGridView1)
+                                                                  End Sub)
+                                          End Sub)
+                      Assert.Empty(staty)
+                  End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ZemeALigySeNabizejiJenKVybraneZobrazeneSoutezi()
         VProgramu(Sub()
                       VlozitTiket()
