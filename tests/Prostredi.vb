@@ -56,6 +56,42 @@ Public Module Prostredi
         Call New DataSetEvidenceTiketuTableAdapters.tabTiketTableAdapter().Insert(Now.Date, "Tiket č. 1", 0, 100, 0, 0, False, False, Nothing, Nothing, Nothing, "AKO", False, "")
     End Sub
 
+    ''' <summary>Open SOLO tickets with odds 2 and stake 100, one for each description.</summary>
+    Public Sub VlozitTikety(ByVal ParamArray popisy() As String)
+        Dim tikety As New DataSetEvidenceTiketuTableAdapters.tabTiketTableAdapter()
+        For Each popis In popisy
+            tikety.Insert(Now.Date, popis, 2.0, 100, 0, 100, False, False, Nothing, Nothing, Nothing, "SOLO", False, "")
+        Next
+    End Sub
+
+    ''' <summary>Filters the main window's tickets by a pattern through the Filtr dialog, or cancels the filter without one.</summary>
+    Public Sub Filtrovat(ByVal okno As FormHlavni, ByVal vzor As String)
+        Dim dialog = Global.Evidence_tiketu.My.MyProject.Forms.FormFiltr
+        PriOtevreni(dialog, Sub()
+                                If vzor Is Nothing Then
+                                    dialog.Button_ZrusitFiltr.PerformClick()
+                                Else
+                                    dialog.TextBox_Popis.Text = vzor
+                                    dialog.Button_Filtr.PerformClick()
+                                End If
+                            End Sub)
+        okno.ToolStripButton1.PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' Like PriZobrazeni, also for a dialog shown again: its Shown event comes only at the first
+    ''' showing, so this acts at the first idle moment once the dialog is visible.
+    ''' </summary>
+    Public Sub PriOtevreni(ByVal formular As Form, ByVal akce As Action)
+        Dim obsluha As EventHandler = Nothing
+        obsluha = Sub(s, e)
+                      If Not formular.Visible Then Return
+                      RemoveHandler Application.Idle, obsluha
+                      akce()
+                  End Sub
+        AddHandler Application.Idle, obsluha
+    End Sub
+
     ''' <summary>The texts a list offers, in its order.</summary>
     Public Function Texty(ByVal seznam As ComboBox) As String()
         Return seznam.Items.Cast(Of Object)().Select(Function(polozka) seznam.GetItemText(polozka)).ToArray()

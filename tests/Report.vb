@@ -3,17 +3,9 @@ Public Class Report
     <Fact>
     Public Sub ReportUkazeTiketyPodleFiltruSeSloupciReportu()
         VProgramu(Sub()
-                      Dim tikety As New DataSetEvidenceTiketuTableAdapters.tabTiketTableAdapter()
-                      For Each popis In {"Tiket č. 1", "Jiný", "Tiket č. 2"}
-                          tikety.Insert(Now.Date, popis, 2.0, 100, 0, 100, False, False, Nothing, Nothing, Nothing, "SOLO", False, "")
-                      Next
+                      VlozitTikety("Tiket č. 1", "Jiný", "Tiket č. 2")
                       Dim okno = Hlavni()
-                      Dim filtr = Global.Evidence_tiketu.My.MyProject.Forms.FormFiltr
-                      PriZobrazeni(filtr, Sub()
-                                              filtr.TextBox_Popis.Text = "Tiket%"
-                                              filtr.Button_Filtr.PerformClick()
-                                          End Sub)
-                      okno.ToolStripButton1.PerformClick()
+                      Filtrovat(okno, "Tiket%")
 
                       ' The report's toolbar button is disabled, so the report is opened as its handler does.
                       Assert.False(okno.ToolStrip_Report.Enabled)
