@@ -106,6 +106,7 @@ Public Class Aktualizace1
             m_generujMax = strObsahSouboru.Substring(6, 2)
             m_generujMin = strObsahSouboru.Substring(8, 1)
             'kontrola verzi
+            m_aktualizaceNelzeZjistit = False
             If m_verze = m_verzeJakaMaByt Then
                 m_aktualizaceJe = False
             Else
@@ -114,8 +115,7 @@ Public Class Aktualizace1
             'smazani souboru s verzema
             My.Computer.FileSystem.DeleteFile(m_souborSVerzi, Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
         Catch ex As Exception
-            ' Short or non-numeric text also lands here; this flag is never reset on the same
-            ' instance.
+            ' Short or non-numeric text also lands here; a later check that succeeds clears this flag.
             m_aktualizaceNelzeZjistit = True
             m_aktualizaceJe = False
         End Try

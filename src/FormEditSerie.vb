@@ -1,15 +1,14 @@
 Public Class FormEditSerie
 
-    Private Sub FormEditSerie_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub FormEditSerie_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Commits any edit still pending in the focused control, so a value the user typed but
         ' never left is saved.
         Me.Validate()                   'Vyrazí uživatele z textového poe
         ' Must follow Validate and come before Update. It commits the current row, including one
         ' made by AddNew, into the DataTable.
         Me.TabSerieBindingSource.EndEdit()
-        ' This sends added, changed and deleted rows to the database in one call. It runs after
-        ' closing, so a failure here cannot keep the dialog open.
-        Me.TabSerieTableAdapter.Update(Me.DataSetEvidenceTiketu.tabSerie)
+        ' This sends added, changed and deleted rows to the database in one call.
+        If Not Ulozeno(e, Sub() Me.TabSerieTableAdapter.Update(Me.DataSetEvidenceTiketu.tabSerie)) Then Return
         Me.Close()
     End Sub
 

@@ -1,9 +1,9 @@
 Public Class FormEditaceHra
 
-    Private Sub FormEditaceHra_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+    Private Sub FormEditaceHra_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         ' Validate pushes the focused control's value into its binding before saving.
         Me.Validate()
-        ulozit()
+        If Not Ulozeno(e, AddressOf ulozit) Then Return
         Me.Close()
     End Sub
     Public Sub ulozit()

@@ -1,6 +1,6 @@
 Public Class FormEditaceSazkovky
 
-    Private Sub FormEditaceSazkovky_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub FormEditaceSazkovky_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         ' Validate and EndEdit push the edit still open in a control or row into the tables, or
         ' the last change would miss the save.
@@ -9,8 +9,10 @@ Public Class FormEditaceSazkovky
         Me.TabSazkovaKancelarSbernaBindingSource.EndEdit()
 
         ' Offices are saved before branches, so new branches refer to offices already stored.
-        Me.TabSazkovaKancelarTableAdapter.Update(Me.DataSetEvidenceTiketu.tabSazkovaKancelar)
-        Me.TabSazkovaKancelarSbernaTableAdapter.Update(Me.DataSetEvidenceTiketu.tabSazkovaKancelarSberna)
+        If Not Ulozeno(e, Sub()
+                              Me.TabSazkovaKancelarTableAdapter.Update(Me.DataSetEvidenceTiketu.tabSazkovaKancelar)
+                              Me.TabSazkovaKancelarSbernaTableAdapter.Update(Me.DataSetEvidenceTiketu.tabSazkovaKancelarSberna)
+                          End Sub) Then Return
         Me.Close()
 
     End Sub

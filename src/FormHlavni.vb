@@ -308,7 +308,7 @@ Public Class FormHlavni
     End Sub
 
     Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click 'Konec
-        End
+        Me.Close()
     End Sub
 
     Private Sub ToolStrip_About_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStrip_About.Click

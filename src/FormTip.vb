@@ -1,12 +1,12 @@
 Public Class FormTip
 
-    Private Sub FormTip_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub FormTip_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Me.Validate()                       'Pokud není ukončena editace
         ' Commits the pending row edit, including a row from AddNew, so Update sees it.
         Me.TabTipBindingSource.EndEdit()    'Potvrdí data v datasetu
         ' Only here do added, edited and deleted rows reach the database; until the form closes
         ' they exist just in the dataset.
-        Me.TabTipTableAdapter.Update(Me.DataSetEvidenceTiketu.tabTip) 'Uloží data do Databáze
+        If Not Ulozeno(e, Sub() Me.TabTipTableAdapter.Update(Me.DataSetEvidenceTiketu.tabTip)) Then Return 'Uloží data do Databáze
         Me.Close()
     End Sub
     ''' <summary>

@@ -85,7 +85,7 @@ Module Relace
     ''' them out, so a record counter that held no text then was 1 px wide. The designer's size, which
     ''' the item gives back once it no longer sizes itself, becomes the least size of the box.
     ''' Mono's finalizer of a ToolStripTextBox disposes its box too, which lays out the strip after
-    ''' what that needs is gone; End leaves the counters to it, so they are not finalized.
+    ''' what that needs is gone; the exit leaves the counters to it, so they are not finalized.
     ''' </summary>
     Public Sub UpravitPocitadla(ByVal ParamArray pocitadla() As ToolStripTextBox)
         For Each pocitadlo As ToolStripTextBox In pocitadla
@@ -94,4 +94,19 @@ Module Relace
             GC.SuppressFinalize(pocitadlo)
         Next
     End Sub
+
+    ''' <summary>
+    ''' Saves an editor's rows as it closes. Where the database refuses a row, it says why and keeps
+    ''' the editor open with its edits, so they can be corrected.
+    ''' </summary>
+    Public Function Ulozeno(ByVal zavreni As FormClosingEventArgs, ByVal ulozit As Action) As Boolean
+        Try
+            ulozit()
+            Return True
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Chyba při ukládání")
+            zavreni.Cancel = True
+            Return False
+        End Try
+    End Function
 End Module

@@ -79,6 +79,47 @@ Public Class NovyTiket
     End Sub
 
     <Fact>
+    Public Sub EditorSeriiPriOdmitnutemUlozeniZustaneOtevrenySeZmenami()
+        VProgramu(Sub()
+                      Dim okno = Hlavni()
+                      Dim tiket = Global.Evidence_tiketu.My.MyProject.Forms.FormNovyTiket
+                      Dim serie = Global.Evidence_tiketu.My.MyProject.Forms.FormEditSerie
+                      Dim hlaseni As New List(Of String)
+                      Dim poZavreni As String() = Nothing
+                      PriZobrazeni(serie, Sub()
+                                              serie.ToolStripButton_Novy.PerformClick()
+                                              serie.TextBox_Serie.Text = "S1"
+                                              ' A second running copy of the program stores its new series under the same ID first.
+                                              Dim jina As New DataSetEvidenceTiketu.tabSerieDataTable()
+                                              jina.AddtabSerieRow("Jiná", True, "")
+                                              Call New DataSetEvidenceTiketuTableAdapters.tabSerieTableAdapter().Update(jina)
+                                              Dim zpravy As EventHandler = Sub(s, e)
+                                                                               For Each zprava In Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot serie AndAlso f IsNot tiket AndAlso f IsNot okno).ToList()
+                                                                                   hlaseni.Add(zprava.Text)
+                                                                                   zprava.Close()
+                                                                               Next
+                                                                           End Sub
+                                              AddHandler Application.Idle, zpravy
+                                              serie.Close()
+                                              RemoveHandler Application.Idle, zpravy
+                                              poZavreni = Bunky(serie.TabSerieDataGridView).Concat({serie.Visible.ToString()}).ToArray()
+                                              serie.ToolStripButton_Delete.PerformClick()
+                                              serie.Close()
+                                          End Sub)
+                      PriZobrazeni(tiket, Sub()
+                                              tiket.Button3.PerformClick()
+                                              tiket.Button5.PerformClick()
+                                          End Sub)
+                      okno.ToolStrip_NovyTiket.PerformClick()
+                      Assert.Equal({"Chyba při ukládání"}, hlaseni)
+                      Assert.Equal({"S1|False", "True"}, poZavreni)
+                      Dim ulozene As New DataSetEvidenceTiketu.tabSerieDataTable()
+                      Call New DataSetEvidenceTiketuTableAdapters.tabSerieTableAdapter().Fill(ulozene)
+                      Assert.Equal({"Jiná"}, ulozene.Cast(Of DataSetEvidenceTiketu.tabSerieRow)().Select(Function(r) r.Série).ToArray())
+                  End Sub)
+    End Sub
+
+    <Fact>
     Public Sub SbernaZustavaPodSvouKancelari()
         VProgramu(Sub()
                       Dim okno = Hlavni()
