@@ -16,14 +16,14 @@ Public Class FormEditSerie
         ZapisovatHned(Me)
         UpravitPocitadla(Me.ToolStripZaznam_Aktualni)
         Me.TabSerieTableAdapter.Fill(Me.DataSetEvidenceTiketu.tabSerie)
-        '############################################# Naplnìní TOOLSTRIP
+        '############################################# Naplnění TOOLSTRIP
         Me.nacteniPoctuzaznamu()
     End Sub
 
     Sub nacteniPoctuzaznamu()
-        '############################################# Naplnìní TOOLSTRIP
-        Me.ToolStripZaznam_Aktualni.Text = TabSerieBindingSource.Position + 1         'Promìnná urèuje aktuální pozici na záznamu 
-        Me.ToolStripZaznam_Soucet.Text = "z " & TabSerieBindingSource.Count() - 0     'Promìnná urèuje poèet celkové poèet záznamù 
+        '############################################# Naplnění TOOLSTRIP
+        Me.ToolStripZaznam_Aktualni.Text = TabSerieBindingSource.Position + 1         'Proměnná určuje aktuální pozici na záznamu 
+        Me.ToolStripZaznam_Soucet.Text = "z " & TabSerieBindingSource.Count()     'Proměnná určuje počet celkové počet záznamů 
     End Sub
 
     Private Sub ToolStripButton_Delete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton_Delete.Click
@@ -32,39 +32,39 @@ Public Class FormEditSerie
             ' The deletion reaches the database only when the form closes. The Count check avoids
             ' removing at position -1.
             TabSerieBindingSource.RemoveAt(Me.TabSerieBindingSource.Position)
-            '############################################# Naplnìní TOOLSTRIP
+            '############################################# Naplnění TOOLSTRIP
             Me.nacteniPoctuzaznamu()
         End If
     End Sub
 
     Private Sub ToolStripButton_Novy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton_Novy.Click
-        'Pøidá do tabSerie prázdné pole
+        'Přidá do tabSerie prázdné pole
         NovyRadek(TabSerieBindingSource)
-        '############################################# Naplnìní TOOLSTRIP
+        '############################################# Naplnění TOOLSTRIP
         Me.nacteniPoctuzaznamu()
     End Sub
 
     Private Sub ToolStripZaznam_MoveFirst_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripZaznam_MoveFirst.Click
-        TabSerieBindingSource.MoveFirst()         'Pøesun na 1. záznam v tabSerie
-        '############################################# Naplnìní TOOLSTRIP
+        TabSerieBindingSource.MoveFirst()         'Přesun na 1. záznam v tabSerie
+        '############################################# Naplnění TOOLSTRIP
         Me.nacteniPoctuzaznamu()
     End Sub
 
     Private Sub ToolStripZaznam_MovePrevious_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripZaznam_MovePrevious.Click
-        TabSerieBindingSource.MovePrevious()       'Pøesun na pøedchozí záznam v tabSerie
-        '############################################# Naplnìní TOOLSTRIP
+        TabSerieBindingSource.MovePrevious()       'Přesun na předchozí záznam v tabSerie
+        '############################################# Naplnění TOOLSTRIP
         Me.nacteniPoctuzaznamu()
     End Sub
 
     Private Sub ToolStripZaznam_DalsiZaznam_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripZaznam_DalsiZaznam.Click
-        TabSerieBindingSource.MoveNext()           'Pøesun na následující záznam v tabSerie
-        '############################################# Naplnìní TOOLSTRIP
+        TabSerieBindingSource.MoveNext()           'Přesun na následující záznam v tabSerie
+        '############################################# Naplnění TOOLSTRIP
         Me.nacteniPoctuzaznamu()
     End Sub
 
     Private Sub ToolStripZaznam_MoveLast_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripZaznam_MoveLast.Click
-        TabSerieBindingSource.MoveLast()          'Pøesun na poslední záznam v tabSerie
-        '############################################# Naplnìní TOOLSTRIP
+        TabSerieBindingSource.MoveLast()          'Přesun na poslední záznam v tabSerie
+        '############################################# Naplnění TOOLSTRIP
         Me.nacteniPoctuzaznamu()
     End Sub
 
