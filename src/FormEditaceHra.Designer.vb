@@ -19,11 +19,11 @@ Partial Class FormEditaceHra
 	End Sub
 	'Required by the Windows Form Designer
 	Private components As System.ComponentModel.IContainer
-	Friend WithEvents Sázková_kancelářTextBox As System.Windows.Forms.TextBox
+	Friend WithEvents SoutěžTextBox As System.Windows.Forms.TextBox
 	Friend WithEvents Panel2 As System.Windows.Forms.Panel
 	Friend WithEvents CheckBox_Zobrazit As System.Windows.Forms.CheckBox
 	Friend WithEvents TextBox_Poznamka As System.Windows.Forms.TextBox
-	Friend WithEvents TabSerieDataGridView As System.Windows.Forms.DataGridView
+	Friend WithEvents TabHraDataGridView As System.Windows.Forms.DataGridView
 	Friend WithEvents Panel1 As System.Windows.Forms.Panel
 	Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
 	Friend WithEvents ToolStripTiketZaznam As System.Windows.Forms.ToolStrip
@@ -71,7 +71,7 @@ Partial Class FormEditaceHra
     'Do not modify it using the code editor.
 	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
-        Dim Sázková_kancelářLabel As System.Windows.Forms.Label
+        Dim SoutěžLabel As System.Windows.Forms.Label
         Dim ZobrazitLabel As System.Windows.Forms.Label
         Dim PoznámkaLabel As System.Windows.Forms.Label
         Dim Label6 As System.Windows.Forms.Label
@@ -86,7 +86,7 @@ Partial Class FormEditaceHra
         Dim DataGridViewCellStyle20 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
         Dim DataGridViewCellStyle21 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
         Dim DataGridViewCellStyle24 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
-        Me.Sázková_kancelářTextBox = New System.Windows.Forms.TextBox
+        Me.SoutěžTextBox = New System.Windows.Forms.TextBox
         Me.TabHraBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.DataSetEvidenceTiketu = New Evidence_tiketu.DataSetEvidenceTiketu
         Me.Panel2 = New System.Windows.Forms.Panel
@@ -115,7 +115,7 @@ Partial Class FormEditaceHra
         Me.StátDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.ZobrazitDataGridViewCheckBoxColumn1 = New System.Windows.Forms.DataGridViewCheckBoxColumn
         Me.PoznámkaDataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn
-        Me.TabSerieDataGridView = New System.Windows.Forms.DataGridView
+        Me.TabHraDataGridView = New System.Windows.Forms.DataGridView
         Me.IDDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.SoutěžDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.ZobrazitDataGridViewCheckBoxColumn = New System.Windows.Forms.DataGridViewCheckBoxColumn
@@ -133,7 +133,7 @@ Partial Class FormEditaceHra
         Me.TabHraTableAdapter = New Evidence_tiketu.DataSetEvidenceTiketuTableAdapters.tabHraTableAdapter
         Me.TabHraStátTableAdapter = New Evidence_tiketu.DataSetEvidenceTiketuTableAdapters.tabHraStátTableAdapter
         Me.TabHraStátLigaTableAdapter = New Evidence_tiketu.DataSetEvidenceTiketuTableAdapters.tabHraStátLigaTableAdapter
-        Sázková_kancelářLabel = New System.Windows.Forms.Label
+        SoutěžLabel = New System.Windows.Forms.Label
         ZobrazitLabel = New System.Windows.Forms.Label
         PoznámkaLabel = New System.Windows.Forms.Label
         Label1 = New System.Windows.Forms.Label
@@ -149,19 +149,19 @@ Partial Class FormEditaceHra
         CType(Me.TabHraStátBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DataGridView2, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.TabSerieDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TabHraDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.ToolStripTiketZaznam.SuspendLayout()
         Me.Panel1.SuspendLayout()
         Me.SuspendLayout()
         '
-        'Sázková_kancelářLabel
+        'SoutěžLabel
         '
-        Sázková_kancelářLabel.AutoSize = True
-        Sázková_kancelářLabel.Location = New System.Drawing.Point(184, 3)
-        Sázková_kancelářLabel.Name = "Sázková_kancelářLabel"
-        Sázková_kancelářLabel.Size = New System.Drawing.Size(43, 13)
-        Sázková_kancelářLabel.TabIndex = 35
-        Sázková_kancelářLabel.Text = "Soutěž:"
+        SoutěžLabel.AutoSize = True
+        SoutěžLabel.Location = New System.Drawing.Point(184, 3)
+        SoutěžLabel.Name = "SoutěžLabel"
+        SoutěžLabel.Size = New System.Drawing.Size(43, 13)
+        SoutěžLabel.TabIndex = 35
+        SoutěžLabel.Text = "Soutěž:"
         '
         'ZobrazitLabel
         '
@@ -235,14 +235,14 @@ Partial Class FormEditaceHra
         Label6.TabIndex = 35
         Label6.Text = "Liga:"
         '
-        'Sázková_kancelářTextBox
+        'SoutěžTextBox
         '
-        Me.Sázková_kancelářTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TabHraBindingSource, "Soutěž", True))
-        Me.Sázková_kancelářTextBox.Location = New System.Drawing.Point(181, 18)
-        Me.Sázková_kancelářTextBox.MaxLength = 20
-        Me.Sázková_kancelářTextBox.Name = "Sázková_kancelářTextBox"
-        Me.Sázková_kancelářTextBox.Size = New System.Drawing.Size(132, 20)
-        Me.Sázková_kancelářTextBox.TabIndex = 36
+        Me.SoutěžTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TabHraBindingSource, "Soutěž", True))
+        Me.SoutěžTextBox.Location = New System.Drawing.Point(181, 18)
+        Me.SoutěžTextBox.MaxLength = 20
+        Me.SoutěžTextBox.Name = "SoutěžTextBox"
+        Me.SoutěžTextBox.Size = New System.Drawing.Size(132, 20)
+        Me.SoutěžTextBox.TabIndex = 36
         '
         'TabHraBindingSource
         '
@@ -264,10 +264,10 @@ Partial Class FormEditaceHra
         Me.Panel2.Controls.Add(Me.Label7)
         Me.Panel2.Controls.Add(Label6)
         Me.Panel2.Controls.Add(Label3)
-        Me.Panel2.Controls.Add(Sázková_kancelářLabel)
+        Me.Panel2.Controls.Add(SoutěžLabel)
         Me.Panel2.Controls.Add(Me.TextBox4)
         Me.Panel2.Controls.Add(Me.TextBox2)
-        Me.Panel2.Controls.Add(Me.Sázková_kancelářTextBox)
+        Me.Panel2.Controls.Add(Me.SoutěžTextBox)
         Me.Panel2.Controls.Add(Label5)
         Me.Panel2.Controls.Add(Label2)
         Me.Panel2.Controls.Add(Me.CheckBox2)
@@ -282,7 +282,7 @@ Partial Class FormEditaceHra
         Me.Panel2.Controls.Add(Me.TextBox_Poznamka)
         Me.Panel2.Controls.Add(Me.DataGridView2)
         Me.Panel2.Controls.Add(Me.DataGridView1)
-        Me.Panel2.Controls.Add(Me.TabSerieDataGridView)
+        Me.Panel2.Controls.Add(Me.TabHraDataGridView)
         Me.Panel2.Controls.Add(Me.ToolStripTiketZaznam)
         Me.Panel2.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Panel2.Location = New System.Drawing.Point(2, 2)
@@ -540,16 +540,16 @@ Partial Class FormEditaceHra
         Me.PoznámkaDataGridViewTextBoxColumn1.Name = "PoznámkaDataGridViewTextBoxColumn1"
         Me.PoznámkaDataGridViewTextBoxColumn1.Visible = False
         '
-        'TabSerieDataGridView
+        'TabHraDataGridView
         '
-        Me.TabSerieDataGridView.AllowUserToAddRows = False
-        Me.TabSerieDataGridView.AllowUserToDeleteRows = False
-        Me.TabSerieDataGridView.AllowUserToResizeRows = False
+        Me.TabHraDataGridView.AllowUserToAddRows = False
+        Me.TabHraDataGridView.AllowUserToDeleteRows = False
+        Me.TabHraDataGridView.AllowUserToResizeRows = False
         DataGridViewCellStyle21.BackColor = System.Drawing.Color.FloralWhite
         DataGridViewCellStyle21.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
-        Me.TabSerieDataGridView.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle21
-        Me.TabSerieDataGridView.AutoGenerateColumns = False
-        Me.TabSerieDataGridView.BackgroundColor = System.Drawing.SystemColors.Window
+        Me.TabHraDataGridView.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle21
+        Me.TabHraDataGridView.AutoGenerateColumns = False
+        Me.TabHraDataGridView.BackgroundColor = System.Drawing.SystemColors.Window
         DataGridViewCellStyle24.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
         DataGridViewCellStyle24.BackColor = System.Drawing.SystemColors.Control
         DataGridViewCellStyle24.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold)
@@ -557,21 +557,21 @@ Partial Class FormEditaceHra
         DataGridViewCellStyle24.SelectionBackColor = System.Drawing.SystemColors.Highlight
         DataGridViewCellStyle24.SelectionForeColor = System.Drawing.SystemColors.HighlightText
         DataGridViewCellStyle24.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
-        Me.TabSerieDataGridView.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle24
-        Me.TabSerieDataGridView.ColumnHeadersHeight = 20
-        Me.TabSerieDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IDDataGridViewTextBoxColumn, Me.SoutěžDataGridViewTextBoxColumn, Me.ZobrazitDataGridViewCheckBoxColumn, Me.PoznámkaDataGridViewTextBoxColumn})
-        Me.TabSerieDataGridView.DataSource = Me.TabHraBindingSource
-        Me.TabSerieDataGridView.EnableHeadersVisualStyles = False
-        Me.TabSerieDataGridView.GridColor = System.Drawing.SystemColors.Window
-        Me.TabSerieDataGridView.Location = New System.Drawing.Point(-1, -1)
-        Me.TabSerieDataGridView.MultiSelect = False
-        Me.TabSerieDataGridView.Name = "TabSerieDataGridView"
-        Me.TabSerieDataGridView.RowHeadersVisible = False
-        Me.TabSerieDataGridView.RowHeadersWidth = 10
-        Me.TabSerieDataGridView.RowTemplate.Height = 19
-        Me.TabSerieDataGridView.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
-        Me.TabSerieDataGridView.Size = New System.Drawing.Size(175, 137)
-        Me.TabSerieDataGridView.TabIndex = 2
+        Me.TabHraDataGridView.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle24
+        Me.TabHraDataGridView.ColumnHeadersHeight = 20
+        Me.TabHraDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IDDataGridViewTextBoxColumn, Me.SoutěžDataGridViewTextBoxColumn, Me.ZobrazitDataGridViewCheckBoxColumn, Me.PoznámkaDataGridViewTextBoxColumn})
+        Me.TabHraDataGridView.DataSource = Me.TabHraBindingSource
+        Me.TabHraDataGridView.EnableHeadersVisualStyles = False
+        Me.TabHraDataGridView.GridColor = System.Drawing.SystemColors.Window
+        Me.TabHraDataGridView.Location = New System.Drawing.Point(-1, -1)
+        Me.TabHraDataGridView.MultiSelect = False
+        Me.TabHraDataGridView.Name = "TabHraDataGridView"
+        Me.TabHraDataGridView.RowHeadersVisible = False
+        Me.TabHraDataGridView.RowHeadersWidth = 10
+        Me.TabHraDataGridView.RowTemplate.Height = 19
+        Me.TabHraDataGridView.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.TabHraDataGridView.Size = New System.Drawing.Size(175, 137)
+        Me.TabHraDataGridView.TabIndex = 2
         '
         'IDDataGridViewTextBoxColumn
         '
@@ -731,7 +731,7 @@ Partial Class FormEditaceHra
         CType(Me.TabHraStátBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DataGridView2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.TabSerieDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TabHraDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ToolStripTiketZaznam.ResumeLayout(False)
         Me.ToolStripTiketZaznam.PerformLayout()
         Me.Panel1.ResumeLayout(False)

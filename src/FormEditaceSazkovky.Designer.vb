@@ -53,7 +53,7 @@ Partial Class FormEditaceSazkovky
         Me.SběrnaDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.ZobrazitDataGridViewCheckBoxColumn1 = New System.Windows.Forms.DataGridViewCheckBoxColumn
         Me.PoznámkaDataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn
-        Me.TabSerieDataGridView = New System.Windows.Forms.DataGridView
+        Me.TabSazkovaKancelarDataGridView = New System.Windows.Forms.DataGridView
         Me.IDDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.SázkováKancelářDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.WwwDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
@@ -64,8 +64,8 @@ Partial Class FormEditaceSazkovky
         Me.ToolStripButton_Novy = New System.Windows.Forms.ToolStripButton
         Me.ToolStripButton_Delete = New System.Windows.Forms.ToolStripButton
         Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator
-        Me.ToolStripSverna_Novy = New System.Windows.Forms.ToolStripButton
-        Me.ToolStripSverna_Delete = New System.Windows.Forms.ToolStripButton
+        Me.ToolStripSberna_Novy = New System.Windows.Forms.ToolStripButton
+        Me.ToolStripSberna_Delete = New System.Windows.Forms.ToolStripButton
         Me.TabSazkovaKancelarTableAdapter = New Evidence_tiketu.DataSetEvidenceTiketuTableAdapters.tabSazkovaKancelarTableAdapter
         Me.Label9 = New System.Windows.Forms.Label
         Me.TabSazkovaKancelarSbernaTableAdapter = New Evidence_tiketu.DataSetEvidenceTiketuTableAdapters.tabSazkovaKancelarSbernaTableAdapter
@@ -82,7 +82,7 @@ Partial Class FormEditaceSazkovky
         CType(Me.DataSetEvidenceTiketu, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TabSazkovaKancelarSbernaBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.TabSerieDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TabSazkovaKancelarDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.ToolStripTiketZaznam.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -180,7 +180,7 @@ Partial Class FormEditaceSazkovky
         Me.Panel2.Controls.Add(PoznámkaLabel)
         Me.Panel2.Controls.Add(Me.TextBox_Poznamka)
         Me.Panel2.Controls.Add(Me.DataGridView1)
-        Me.Panel2.Controls.Add(Me.TabSerieDataGridView)
+        Me.Panel2.Controls.Add(Me.TabSazkovaKancelarDataGridView)
         Me.Panel2.Controls.Add(Me.ToolStripTiketZaznam)
         Me.Panel2.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Panel2.Location = New System.Drawing.Point(2, 2)
@@ -344,16 +344,16 @@ Partial Class FormEditaceSazkovky
         Me.PoznámkaDataGridViewTextBoxColumn1.Name = "PoznámkaDataGridViewTextBoxColumn1"
         Me.PoznámkaDataGridViewTextBoxColumn1.Visible = False
         '
-        'TabSerieDataGridView
+        'TabSazkovaKancelarDataGridView
         '
-        Me.TabSerieDataGridView.AllowUserToAddRows = False
-        Me.TabSerieDataGridView.AllowUserToDeleteRows = False
-        Me.TabSerieDataGridView.AllowUserToResizeRows = False
+        Me.TabSazkovaKancelarDataGridView.AllowUserToAddRows = False
+        Me.TabSazkovaKancelarDataGridView.AllowUserToDeleteRows = False
+        Me.TabSazkovaKancelarDataGridView.AllowUserToResizeRows = False
         DataGridViewCellStyle1.BackColor = System.Drawing.Color.FloralWhite
         DataGridViewCellStyle1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
-        Me.TabSerieDataGridView.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle1
-        Me.TabSerieDataGridView.AutoGenerateColumns = False
-        Me.TabSerieDataGridView.BackgroundColor = System.Drawing.SystemColors.Window
+        Me.TabSazkovaKancelarDataGridView.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle1
+        Me.TabSazkovaKancelarDataGridView.AutoGenerateColumns = False
+        Me.TabSazkovaKancelarDataGridView.BackgroundColor = System.Drawing.SystemColors.Window
         DataGridViewCellStyle2.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
         DataGridViewCellStyle2.BackColor = System.Drawing.SystemColors.Control
         DataGridViewCellStyle2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold)
@@ -361,21 +361,21 @@ Partial Class FormEditaceSazkovky
         DataGridViewCellStyle2.SelectionBackColor = System.Drawing.SystemColors.Highlight
         DataGridViewCellStyle2.SelectionForeColor = System.Drawing.SystemColors.HighlightText
         DataGridViewCellStyle2.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
-        Me.TabSerieDataGridView.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle2
-        Me.TabSerieDataGridView.ColumnHeadersHeight = 20
-        Me.TabSerieDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IDDataGridViewTextBoxColumn, Me.SázkováKancelářDataGridViewTextBoxColumn, Me.WwwDataGridViewTextBoxColumn, Me.ZobrazitDataGridViewCheckBoxColumn, Me.PoznámkaDataGridViewTextBoxColumn})
-        Me.TabSerieDataGridView.DataSource = Me.TabSazkovaKancelarBindingSource
-        Me.TabSerieDataGridView.EnableHeadersVisualStyles = False
-        Me.TabSerieDataGridView.GridColor = System.Drawing.SystemColors.Window
-        Me.TabSerieDataGridView.Location = New System.Drawing.Point(-1, -1)
-        Me.TabSerieDataGridView.MultiSelect = False
-        Me.TabSerieDataGridView.Name = "TabSerieDataGridView"
-        Me.TabSerieDataGridView.RowHeadersVisible = False
-        Me.TabSerieDataGridView.RowHeadersWidth = 10
-        Me.TabSerieDataGridView.RowTemplate.Height = 19
-        Me.TabSerieDataGridView.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
-        Me.TabSerieDataGridView.Size = New System.Drawing.Size(175, 193)
-        Me.TabSerieDataGridView.TabIndex = 2
+        Me.TabSazkovaKancelarDataGridView.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle2
+        Me.TabSazkovaKancelarDataGridView.ColumnHeadersHeight = 20
+        Me.TabSazkovaKancelarDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IDDataGridViewTextBoxColumn, Me.SázkováKancelářDataGridViewTextBoxColumn, Me.WwwDataGridViewTextBoxColumn, Me.ZobrazitDataGridViewCheckBoxColumn, Me.PoznámkaDataGridViewTextBoxColumn})
+        Me.TabSazkovaKancelarDataGridView.DataSource = Me.TabSazkovaKancelarBindingSource
+        Me.TabSazkovaKancelarDataGridView.EnableHeadersVisualStyles = False
+        Me.TabSazkovaKancelarDataGridView.GridColor = System.Drawing.SystemColors.Window
+        Me.TabSazkovaKancelarDataGridView.Location = New System.Drawing.Point(-1, -1)
+        Me.TabSazkovaKancelarDataGridView.MultiSelect = False
+        Me.TabSazkovaKancelarDataGridView.Name = "TabSazkovaKancelarDataGridView"
+        Me.TabSazkovaKancelarDataGridView.RowHeadersVisible = False
+        Me.TabSazkovaKancelarDataGridView.RowHeadersWidth = 10
+        Me.TabSazkovaKancelarDataGridView.RowTemplate.Height = 19
+        Me.TabSazkovaKancelarDataGridView.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.TabSazkovaKancelarDataGridView.Size = New System.Drawing.Size(175, 193)
+        Me.TabSazkovaKancelarDataGridView.TabIndex = 2
         '
         'IDDataGridViewTextBoxColumn
         '
@@ -420,7 +420,7 @@ Partial Class FormEditaceSazkovky
         Me.ToolStripTiketZaznam.BackColor = System.Drawing.Color.Gainsboro
         Me.ToolStripTiketZaznam.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.ToolStripTiketZaznam.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
-        Me.ToolStripTiketZaznam.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripSeparator5, Me.ToolStripButton_Novy, Me.ToolStripButton_Delete, Me.ToolStripSeparator2, Me.ToolStripSverna_Novy, Me.ToolStripSverna_Delete})
+        Me.ToolStripTiketZaznam.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripSeparator5, Me.ToolStripButton_Novy, Me.ToolStripButton_Delete, Me.ToolStripSeparator2, Me.ToolStripSberna_Novy, Me.ToolStripSberna_Delete})
         Me.ToolStripTiketZaznam.Location = New System.Drawing.Point(0, 330)
         Me.ToolStripTiketZaznam.Name = "ToolStripTiketZaznam"
         Me.ToolStripTiketZaznam.RenderMode = System.Windows.Forms.ToolStripRenderMode.System
@@ -458,25 +458,25 @@ Partial Class FormEditaceSazkovky
         Me.ToolStripSeparator2.Name = "ToolStripSeparator2"
         Me.ToolStripSeparator2.Size = New System.Drawing.Size(6, 25)
         '
-        'ToolStripSverna_Novy
+        'ToolStripSberna_Novy
         '
-        Me.ToolStripSverna_Novy.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.ToolStripSverna_Novy.Image = My.Resources.Resources._05Novy
-        Me.ToolStripSverna_Novy.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripSverna_Novy.Name = "ToolStripSverna_Novy"
-        Me.ToolStripSverna_Novy.Size = New System.Drawing.Size(23, 22)
-        Me.ToolStripSverna_Novy.Text = "Nový záznam"
-        Me.ToolStripSverna_Novy.ToolTipText = "Nová sběrna"
+        Me.ToolStripSberna_Novy.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.ToolStripSberna_Novy.Image = My.Resources.Resources._05Novy
+        Me.ToolStripSberna_Novy.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.ToolStripSberna_Novy.Name = "ToolStripSberna_Novy"
+        Me.ToolStripSberna_Novy.Size = New System.Drawing.Size(23, 22)
+        Me.ToolStripSberna_Novy.Text = "Nový záznam"
+        Me.ToolStripSberna_Novy.ToolTipText = "Nová sběrna"
         '
-        'ToolStripSverna_Delete
+        'ToolStripSberna_Delete
         '
-        Me.ToolStripSverna_Delete.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.ToolStripSverna_Delete.Image = My.Resources.Resources._06Delete
-        Me.ToolStripSverna_Delete.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripSverna_Delete.Name = "ToolStripSverna_Delete"
-        Me.ToolStripSverna_Delete.Size = New System.Drawing.Size(23, 22)
-        Me.ToolStripSverna_Delete.Text = "ToolStripButton1"
-        Me.ToolStripSverna_Delete.ToolTipText = "Smazat sběrnu"
+        Me.ToolStripSberna_Delete.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.ToolStripSberna_Delete.Image = My.Resources.Resources._06Delete
+        Me.ToolStripSberna_Delete.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.ToolStripSberna_Delete.Name = "ToolStripSberna_Delete"
+        Me.ToolStripSberna_Delete.Size = New System.Drawing.Size(23, 22)
+        Me.ToolStripSberna_Delete.Text = "ToolStripButton1"
+        Me.ToolStripSberna_Delete.ToolTipText = "Smazat sběrnu"
         '
         'TabSazkovaKancelarTableAdapter
         '
@@ -517,7 +517,7 @@ Partial Class FormEditaceSazkovky
         CType(Me.DataSetEvidenceTiketu, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TabSazkovaKancelarSbernaBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.TabSerieDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TabSazkovaKancelarDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ToolStripTiketZaznam.ResumeLayout(False)
         Me.ToolStripTiketZaznam.PerformLayout()
         Me.ResumeLayout(False)
@@ -527,7 +527,7 @@ Partial Class FormEditaceSazkovky
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents CheckBox_Zobrazit As System.Windows.Forms.CheckBox
     Friend WithEvents TextBox_Poznamka As System.Windows.Forms.TextBox
-    Friend WithEvents TabSerieDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents TabSazkovaKancelarDataGridView As System.Windows.Forms.DataGridView
     Friend WithEvents ToolStripTiketZaznam As System.Windows.Forms.ToolStrip
     Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripButton_Novy As System.Windows.Forms.ToolStripButton
@@ -556,6 +556,6 @@ Partial Class FormEditaceSazkovky
     Friend WithEvents SběrnaDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents ZobrazitDataGridViewCheckBoxColumn1 As System.Windows.Forms.DataGridViewCheckBoxColumn
     Friend WithEvents PoznámkaDataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents ToolStripSverna_Novy As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripSverna_Delete As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSberna_Novy As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSberna_Delete As System.Windows.Forms.ToolStripButton
 End Class

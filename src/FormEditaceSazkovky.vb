@@ -35,13 +35,13 @@ Public Class FormEditaceSazkovky
         NovyRadek(Me.TabSazkovaKancelarBindingSource)
     End Sub
 
-    Private Sub ToolStripSverna_Novy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripSverna_Novy.Click
+    Private Sub ToolStripSberna_Novy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripSberna_Novy.Click
         ' The branch source follows the office relation, so a new branch belongs to the selected
         ' office.
         NovyRadek(Me.TabSazkovaKancelarSbernaBindingSource)
     End Sub
 
-    Private Sub ToolStripSverna_Delete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripSverna_Delete.Click
+    Private Sub ToolStripSberna_Delete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripSberna_Delete.Click
         If Me.TabSazkovaKancelarSbernaBindingSource.Count > 0 Then Me.TabSazkovaKancelarSbernaBindingSource.RemoveAt(Me.TabSazkovaKancelarSbernaBindingSource.Position)
     End Sub
 

@@ -206,7 +206,7 @@ Public Class FormHlavni
         ToolStripZaznam_SoucetZaznamu.Text = "z " & TabTiketZaznamBindingSource.Count
     End Sub
     Public Sub nacteniSouctu()
-        Dim souctZiskTiketuMonOpera As Double = TabTiketTableAdapter.ScalarSoucetZisk 'součet zisků všech tiketů
+        Dim souctZiskTiketu As Double = TabTiketTableAdapter.ScalarSoucetZisk 'součet zisků všech tiketů
         Dim vkladTiketu As Double
         ' Any failure of the stake sum falls back to 1, so the percentage below never divides by a
         ' value that could not be read.
@@ -216,15 +216,15 @@ Public Class FormHlavni
             vkladTiketu = 1
         End Try
         '***NAČTENÍ SOUČTU DO STATUSTRIP******
-        ToolStripTiket_Soucet.Text = FormatNumber(souctZiskTiketuMonOpera, 2)
-        If souctZiskTiketuMonOpera >= 0 Then
+        ToolStripTiket_Soucet.Text = FormatNumber(souctZiskTiketu, 2)
+        If souctZiskTiketu >= 0 Then
             ToolStripTiket_Soucet.BackColor = Color.PaleGreen
         Else
             ToolStripTiket_Soucet.BackColor = Color.Red
         End If
         ' Equals profit / stakes * 100. Example: stakes 1000 and profit 150 give 15%. With the
         ' fallback stake of 1 it shows profit * 100.
-        Dim souctTiketuVProcentech As Double = (vkladTiketu + souctZiskTiketuMonOpera) / vkladTiketu * 100 - 100
+        Dim souctTiketuVProcentech As Double = (vkladTiketu + souctZiskTiketu) / vkladTiketu * 100 - 100
         ToolStripSoucetVProcentech.Text = FormatNumber(souctTiketuVProcentech, 2) & "%"
         If souctTiketuVProcentech >= 0 Then
             ToolStripSoucetVProcentech.BackColor = Color.PaleGreen

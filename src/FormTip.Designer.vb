@@ -25,18 +25,18 @@ Partial Class FormTip
         Me.components = New System.ComponentModel.Container()
         Dim DataGridViewCellStyle1 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
         Dim DataGridViewCellStyle2 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
-        Dim SérieLabel As System.Windows.Forms.Label
+        Dim TipLabel As System.Windows.Forms.Label
         Dim ZobrazitLabel As System.Windows.Forms.Label
         Dim PoznámkaLabel As System.Windows.Forms.Label
         Me.Panel1 = New System.Windows.Forms.Panel()
         Me.Panel2 = New System.Windows.Forms.Panel()
         Me.Label9 = New System.Windows.Forms.Label()
-        Me.TextBox_Serie = New System.Windows.Forms.TextBox()
+        Me.TextBox_Tip = New System.Windows.Forms.TextBox()
         Me.TabTipBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.DataSetEvidenceTiketu = New Evidence_tiketu.DataSetEvidenceTiketu()
         Me.CheckBox_Zobrazit = New System.Windows.Forms.CheckBox()
         Me.TextBox_Poznamka = New System.Windows.Forms.TextBox()
-        Me.TabSerieDataGridView = New System.Windows.Forms.DataGridView()
+        Me.TabTipDataGridView = New System.Windows.Forms.DataGridView()
         Me.IDDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.TipDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.ZobrazitDataGridViewCheckBoxColumn = New System.Windows.Forms.DataGridViewCheckBoxColumn()
@@ -54,25 +54,25 @@ Partial Class FormTip
         Me.ToolStripButton_Novy = New System.Windows.Forms.ToolStripButton()
         Me.ToolStripButton_Delete = New System.Windows.Forms.ToolStripButton()
         Me.TabTipTableAdapter = New Evidence_tiketu.DataSetEvidenceTiketuTableAdapters.tabTipTableAdapter()
-        SérieLabel = New System.Windows.Forms.Label()
+        TipLabel = New System.Windows.Forms.Label()
         ZobrazitLabel = New System.Windows.Forms.Label()
         PoznámkaLabel = New System.Windows.Forms.Label()
         Me.Panel1.SuspendLayout()
         Me.Panel2.SuspendLayout()
         CType(Me.TabTipBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DataSetEvidenceTiketu, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.TabSerieDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TabTipDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.ToolStripTiketZaznam.SuspendLayout()
         Me.SuspendLayout()
         '
-        'SérieLabel
+        'TipLabel
         '
-        SérieLabel.AutoSize = True
-        SérieLabel.Location = New System.Drawing.Point(184, 7)
-        SérieLabel.Name = "SérieLabel"
-        SérieLabel.Size = New System.Drawing.Size(25, 13)
-        SérieLabel.TabIndex = 4
-        SérieLabel.Text = "Tip:"
+        TipLabel.AutoSize = True
+        TipLabel.Location = New System.Drawing.Point(184, 7)
+        TipLabel.Name = "TipLabel"
+        TipLabel.Size = New System.Drawing.Size(25, 13)
+        TipLabel.TabIndex = 4
+        TipLabel.Text = "Tip:"
         '
         'ZobrazitLabel
         '
@@ -108,13 +108,13 @@ Partial Class FormTip
         Me.Panel2.BackColor = System.Drawing.SystemColors.Control
         Me.Panel2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Panel2.Controls.Add(Me.Label9)
-        Me.Panel2.Controls.Add(SérieLabel)
-        Me.Panel2.Controls.Add(Me.TextBox_Serie)
+        Me.Panel2.Controls.Add(TipLabel)
+        Me.Panel2.Controls.Add(Me.TextBox_Tip)
         Me.Panel2.Controls.Add(ZobrazitLabel)
         Me.Panel2.Controls.Add(Me.CheckBox_Zobrazit)
         Me.Panel2.Controls.Add(PoznámkaLabel)
         Me.Panel2.Controls.Add(Me.TextBox_Poznamka)
-        Me.Panel2.Controls.Add(Me.TabSerieDataGridView)
+        Me.Panel2.Controls.Add(Me.TabTipDataGridView)
         Me.Panel2.Controls.Add(Me.ToolStripTiketZaznam)
         Me.Panel2.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Panel2.Location = New System.Drawing.Point(2, 2)
@@ -131,14 +131,14 @@ Partial Class FormTip
         Me.Label9.TabIndex = 11
         Me.Label9.Text = "Label7"
         '
-        'TextBox_Serie
+        'TextBox_Tip
         '
-        Me.TextBox_Serie.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TabTipBindingSource, "Tip", True))
-        Me.TextBox_Serie.Location = New System.Drawing.Point(181, 22)
-        Me.TextBox_Serie.MaxLength = 20
-        Me.TextBox_Serie.Name = "TextBox_Serie"
-        Me.TextBox_Serie.Size = New System.Drawing.Size(132, 20)
-        Me.TextBox_Serie.TabIndex = 5
+        Me.TextBox_Tip.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TabTipBindingSource, "Tip", True))
+        Me.TextBox_Tip.Location = New System.Drawing.Point(181, 22)
+        Me.TextBox_Tip.MaxLength = 20
+        Me.TextBox_Tip.Name = "TextBox_Tip"
+        Me.TextBox_Tip.Size = New System.Drawing.Size(132, 20)
+        Me.TextBox_Tip.TabIndex = 5
         '
         'TabTipBindingSource
         '
@@ -167,16 +167,16 @@ Partial Class FormTip
         Me.TextBox_Poznamka.Size = New System.Drawing.Size(132, 92)
         Me.TextBox_Poznamka.TabIndex = 9
         '
-        'TabSerieDataGridView
+        'TabTipDataGridView
         '
-        Me.TabSerieDataGridView.AllowUserToAddRows = False
-        Me.TabSerieDataGridView.AllowUserToDeleteRows = False
-        Me.TabSerieDataGridView.AllowUserToResizeRows = False
+        Me.TabTipDataGridView.AllowUserToAddRows = False
+        Me.TabTipDataGridView.AllowUserToDeleteRows = False
+        Me.TabTipDataGridView.AllowUserToResizeRows = False
         DataGridViewCellStyle1.BackColor = System.Drawing.Color.FloralWhite
         DataGridViewCellStyle1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
-        Me.TabSerieDataGridView.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle1
-        Me.TabSerieDataGridView.AutoGenerateColumns = False
-        Me.TabSerieDataGridView.BackgroundColor = System.Drawing.SystemColors.Window
+        Me.TabTipDataGridView.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle1
+        Me.TabTipDataGridView.AutoGenerateColumns = False
+        Me.TabTipDataGridView.BackgroundColor = System.Drawing.SystemColors.Window
         DataGridViewCellStyle2.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
         DataGridViewCellStyle2.BackColor = System.Drawing.SystemColors.Control
         DataGridViewCellStyle2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold)
@@ -184,21 +184,21 @@ Partial Class FormTip
         DataGridViewCellStyle2.SelectionBackColor = System.Drawing.SystemColors.Highlight
         DataGridViewCellStyle2.SelectionForeColor = System.Drawing.SystemColors.HighlightText
         DataGridViewCellStyle2.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
-        Me.TabSerieDataGridView.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle2
-        Me.TabSerieDataGridView.ColumnHeadersHeight = 20
-        Me.TabSerieDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IDDataGridViewTextBoxColumn, Me.TipDataGridViewTextBoxColumn, Me.ZobrazitDataGridViewCheckBoxColumn, Me.PoznámkaDataGridViewTextBoxColumn})
-        Me.TabSerieDataGridView.DataSource = Me.TabTipBindingSource
-        Me.TabSerieDataGridView.EnableHeadersVisualStyles = False
-        Me.TabSerieDataGridView.GridColor = System.Drawing.SystemColors.Window
-        Me.TabSerieDataGridView.Location = New System.Drawing.Point(-1, -1)
-        Me.TabSerieDataGridView.MultiSelect = False
-        Me.TabSerieDataGridView.Name = "TabSerieDataGridView"
-        Me.TabSerieDataGridView.RowHeadersVisible = False
-        Me.TabSerieDataGridView.RowHeadersWidth = 10
-        Me.TabSerieDataGridView.RowTemplate.Height = 19
-        Me.TabSerieDataGridView.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
-        Me.TabSerieDataGridView.Size = New System.Drawing.Size(175, 193)
-        Me.TabSerieDataGridView.TabIndex = 2
+        Me.TabTipDataGridView.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle2
+        Me.TabTipDataGridView.ColumnHeadersHeight = 20
+        Me.TabTipDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IDDataGridViewTextBoxColumn, Me.TipDataGridViewTextBoxColumn, Me.ZobrazitDataGridViewCheckBoxColumn, Me.PoznámkaDataGridViewTextBoxColumn})
+        Me.TabTipDataGridView.DataSource = Me.TabTipBindingSource
+        Me.TabTipDataGridView.EnableHeadersVisualStyles = False
+        Me.TabTipDataGridView.GridColor = System.Drawing.SystemColors.Window
+        Me.TabTipDataGridView.Location = New System.Drawing.Point(-1, -1)
+        Me.TabTipDataGridView.MultiSelect = False
+        Me.TabTipDataGridView.Name = "TabTipDataGridView"
+        Me.TabTipDataGridView.RowHeadersVisible = False
+        Me.TabTipDataGridView.RowHeadersWidth = 10
+        Me.TabTipDataGridView.RowTemplate.Height = 19
+        Me.TabTipDataGridView.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.TabTipDataGridView.Size = New System.Drawing.Size(175, 193)
+        Me.TabTipDataGridView.TabIndex = 2
         '
         'IDDataGridViewTextBoxColumn
         '
@@ -350,7 +350,7 @@ Partial Class FormTip
         Me.Panel2.PerformLayout()
         CType(Me.TabTipBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DataSetEvidenceTiketu, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.TabSerieDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TabTipDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ToolStripTiketZaznam.ResumeLayout(False)
         Me.ToolStripTiketZaznam.PerformLayout()
         Me.ResumeLayout(False)
@@ -359,10 +359,10 @@ Partial Class FormTip
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents Label9 As System.Windows.Forms.Label
-    Friend WithEvents TextBox_Serie As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Tip As System.Windows.Forms.TextBox
     Friend WithEvents CheckBox_Zobrazit As System.Windows.Forms.CheckBox
     Friend WithEvents TextBox_Poznamka As System.Windows.Forms.TextBox
-    Friend WithEvents TabSerieDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents TabTipDataGridView As System.Windows.Forms.DataGridView
     Friend WithEvents ToolStripTiketZaznam As System.Windows.Forms.ToolStrip
     Friend WithEvents ToolStripZaznam_MoveFirst As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripZaznam_MovePrevious As System.Windows.Forms.ToolStripButton

@@ -60,7 +60,7 @@ Public Class FormTip
     ''' <summary>
     ''' The grid shares the binding source, so a click can change the current row.
     ''' </summary>
-    Private Sub TabSerieDataGridView_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabSerieDataGridView.Click
+    Private Sub TabTipDataGridView_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabTipDataGridView.Click
         nacteniPoctuzaznamu()
 
     End Sub

@@ -130,7 +130,7 @@ Public Class NovyTiket
                                                      sazkovky.ToolStripButton_Novy.PerformClick()
                                                      sazkovky.Sázková_kancelářTextBox.Text = nazev
                                                      sazkovky.CheckBox_Zobrazit.Checked = True
-                                                     sazkovky.ToolStripSverna_Novy.PerformClick()
+                                                     sazkovky.ToolStripSberna_Novy.PerformClick()
                                                      sazkovky.TextBox2.Text = "Sběrna " & nazev
                                                      sazkovky.CheckBox1.Checked = True
                                                  Next

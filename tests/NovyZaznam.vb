@@ -72,7 +72,7 @@ Public Class NovyZaznam
                                               VEditoruHry(zaznam, Sub(editor)
                                                                       For Each soutez In {"Fotbal", "Hokej"}
                                                                           editor.ToolStripSoutez_Novy.PerformClick()
-                                                                          Vyplnit(editor.Sázková_kancelářTextBox, editor.CheckBox_Zobrazit, soutez)
+                                                                          Vyplnit(editor.SoutěžTextBox, editor.CheckBox_Zobrazit, soutez)
                                                                           For Each stat In {" A", " B"}
                                                                               editor.ToolStripStat_Novy.PerformClick()
                                                                               Vyplnit(editor.TextBox2, editor.CheckBox1, soutez & stat)
@@ -161,8 +161,8 @@ Public Class NovyZaznam
                       Dim pole As New List(Of String)
                       VNovemZaznamu(okno, Sub(zaznam) VEditoruHry(zaznam, Sub(editor)
                                                                               For Each radek In {1, 0}
-                                                                                  editor.TabSerieDataGridView.CurrentCell = editor.TabSerieDataGridView(1, radek)
-                                                                                  pole.Add(String.Join("|", editor.Sázková_kancelářTextBox.Text, editor.TextBox2.Text, editor.CheckBox1.Checked, editor.TextBox4.Text, editor.CheckBox2.Checked))
+                                                                                  editor.TabHraDataGridView.CurrentCell = editor.TabHraDataGridView(1, radek)
+                                                                                  pole.Add(String.Join("|", editor.SoutěžTextBox.Text, editor.TextBox2.Text, editor.CheckBox1.Checked, editor.TextBox4.Text, editor.CheckBox2.Checked))
                                                                               Next
                                                                           End Sub))
                       Assert.Equal({"Tenis||False||False", "Fotbal|Cesko|True|1. liga|True"}, pole)
@@ -181,12 +181,12 @@ Public Class NovyZaznam
                       Dim staty As String() = Nothing
                       VNovemZaznamu(okno, Sub(zaznam)
                                               VEditoruHry(zaznam, Sub(editor)
-                                                                      editor.TabSerieDataGridView.CurrentCell = editor.TabSerieDataGridView(1, 1)
+                                                                      editor.TabHraDataGridView.CurrentCell = editor.TabHraDataGridView(1, 1)
                                                                       editor.ToolStripSoutez_Delete.PerformClick()
                                                                   End Sub)
                                               VEditoruHry(zaznam, Sub(editor)
                                                                       editor.ToolStripSoutez_Novy.PerformClick()
-                                                                      Vyplnit(editor.Sázková_kancelářTextBox, editor.CheckBox_Zobrazit, "Golf")
+                                                                      Vyplnit(editor.SoutěžTextBox, editor.CheckBox_Zobrazit, "Golf")
                                                                       staty = Bunky(editor.DataGridView1)
                                                                   End Sub)
                                           End Sub)
@@ -231,7 +231,7 @@ Public Class NovyZaznam
                                                                        Try
                                                                            For Each tip In {"1", "2"}
                                                                                editor.ToolStripButton_Novy.PerformClick()
-                                                                               Vyplnit(editor.TextBox_Serie, editor.CheckBox_Zobrazit, tip)
+                                                                               Vyplnit(editor.TextBox_Tip, editor.CheckBox_Zobrazit, tip)
                                                                            Next
                                                                            stavy.Add(editor.ToolStripZaznam_Aktualni.Text & " " & editor.ToolStripZaznam_Soucet.Text)
                                                                            editor.ToolStripZaznam_MoveFirst.PerformClick()
