@@ -270,8 +270,7 @@ Public Class FormHlavni
                 _binDohrano.Text = True
             Else
                 ' Equals minus the stake. Example: stake 100 gives 100 - 200 = -100.
-                Dim vypocetVklad As Double = _binVklad.Text - (2 * _binVklad.Text)
-                _binZisk.Text = (vypocetVklad)
+                _binZisk.Text = _binVklad.Text - (2 * _binVklad.Text)
                 _binDohrano.Text = True
                 Exit For
             End If

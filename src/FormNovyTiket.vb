@@ -15,7 +15,7 @@ Public Class FormNovyTiket
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' The value members equal the display members, so the shown texts are stored. The stake is
         ' converted from Decimal to Double and lies between 0.02 and 1,000,000.
-        FormHlavni.TabTiketTableAdapter.Insert(Now.Date.ToString, TextBox_Popis.Text, 0, CType(NumericUpDown_Vklad.Value, Double), 0, 0, False, CheckBox_MP.Checked, Me.ComboBox_Serie.SelectedValue, Me.ComboBox_SazkovaKancelar.SelectedValue, Me.ComboBox_Sberna.SelectedValue, Me.ComboBox_TypSazky.SelectedValue, False, TextBox_Poznámka.Text)
+        FormHlavni.TabTiketTableAdapter.Insert(Now.Date.ToString, TextBox_Popis.Text, 0, NumericUpDown_Vklad.Value, 0, 0, False, CheckBox_MP.Checked, Me.ComboBox_Serie.SelectedValue, Me.ComboBox_SazkovaKancelar.SelectedValue, Me.ComboBox_Sberna.SelectedValue, Me.ComboBox_TypSazky.SelectedValue, False, TextBox_Poznámka.Text)
         Me.Close()
     End Sub
 

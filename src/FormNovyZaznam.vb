@@ -20,7 +20,7 @@ Public Class FormNovyZaznam
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' The value members equal the display members, so the shown texts are stored. The odds are
         ' converted from Decimal to Double and lie between 1 and 1000.
-        FormHlavni.TabTiketZaznamTableAdapter.Insert(FormHlavni._binIDTiketu.Text, DateTimePicker_Datum.Value.Date, TextBox_Domaci.Text, TextBox_Hoste.Text, TextBox_Skore.Text, Me.ComboBox_Tip.SelectedValue, CType(NumericUpDown_Kurz.Value, Double), Me.ComboBox_Hra.SelectedValue, Me.ComboBox_Zeme.SelectedValue, Me.ComboBox_Liga.SelectedValue, CShort(NumericUpDown_Kolo.Value), False, False, TextBox_Poznámka.Text)
+        FormHlavni.TabTiketZaznamTableAdapter.Insert(FormHlavni._binIDTiketu.Text, DateTimePicker_Datum.Value.Date, TextBox_Domaci.Text, TextBox_Hoste.Text, TextBox_Skore.Text, Me.ComboBox_Tip.SelectedValue, NumericUpDown_Kurz.Value, Me.ComboBox_Hra.SelectedValue, Me.ComboBox_Zeme.SelectedValue, Me.ComboBox_Liga.SelectedValue, CShort(NumericUpDown_Kolo.Value), False, False, TextBox_Poznámka.Text)
         Me.Close()
     End Sub
 
